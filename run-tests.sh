@@ -4,6 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build tests/MathsTestForKids.Tests.vbproj -nologo -v q
+dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q
 source stubs/up.sh
 mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
     tests/bin/Debug/net48/MathsTestForKids.Tests.dll -noshadow -xml tests/results.xml

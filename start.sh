@@ -3,5 +3,6 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src/MathsTestForKids.vbproj -nologo -v q
+dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q
 source stubs/up.sh
 exec mono src/bin/Debug/net48/MathsTestForKids.exe

@@ -254,6 +254,7 @@ Public Class CoverWrite6Questions
         ds.Tables("Capitals4").Rows(inc).Item(9) = TextBox4.Text
         ds.Tables("Capitals4").Rows(inc).Item(10) = TextBox5.Text
         ds.Tables("Capitals4").Rows(inc).Item(11) = TextBox6.Text
+        da.Update(ds, "Capitals4")
         MsgBox("Data updated")
         ' - closing connection
         con.Close()

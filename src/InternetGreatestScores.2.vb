@@ -419,7 +419,7 @@ Partial Public Class InternetGreatestScores
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' The main menu is shown before this form closes. Close does not end the handler, so the
         ' two Hide calls after it still run.
         MathsForAll.Show()
@@ -436,7 +436,7 @@ Partial Public Class InternetGreatestScores
     ''' This sets the label from MultiplicationGameL1 when that text is non-empty, and otherwise
     ''' from the main menu label. It does not query the tables again.
     ''' </summary>
-    Private Sub refreshBtn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub refreshBtn_Click(sender As System.Object, e As System.EventArgs) Handles refreshBtn.Click
         If MultiplicationGameL1.Text <> "" Then
             UserNameLoggedinLabel.Text = MultiplicationGameL1.Text
         Else

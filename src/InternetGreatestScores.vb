@@ -282,7 +282,7 @@ Partial Public Class InternetGreatestScores
     ''' replacing them, unless that table has a primary key. Refilling ds on refresh without
     ''' clearing it would therefore show each row twice.
     ''' </summary>
-    Dim ds As DataSet
+    Dim ds As New DataSet
     ''' <summary>
     ''' Fill opens the connection itself when it is closed and closes it again afterwards. If the
     ''' connection was already open, Fill leaves it open.

@@ -305,6 +305,10 @@ Partial Class Level8_40
         Me.Button2.Text = "Home"
         Me.Button2.UseVisualStyleBackColor = True
         '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1000
+        '
         'Level8_40
         '
         Me.AcceptButton = Me.ButtonNext

@@ -108,7 +108,7 @@ Public Class Level8_40
         CorrectAnswerTextBox.Text = Label1.Text - Label3.Text
     End Sub
 
-    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         ' The countdown is kept only as text and starts from "170". The loop stops on an exact
         ' match with "0".
         TimerTextBox1.Text = TimerTextBox1.Text - 1

@@ -301,6 +301,7 @@ Partial Class Level9_40
         '
         'Timer1
         '
+        Me.Timer1.Interval = 1000
         '
         'Button2
         '

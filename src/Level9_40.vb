@@ -99,7 +99,7 @@ Public Class Level9_40
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) - CDbl(Label3.Text)
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Counts down from the box's text, starting at 170, and stops play only at exactly 0.
         TimerTextBox1.Text = CDbl(TimerTextBox1.Text) - 1
         If TimerTextBox1.Text = "0" Then

@@ -29,324 +29,324 @@ Public Class SpanishNumbers
         ' most one assignment runs. On no match TextBox2 keeps its last word rather than being
         ' cleared.
         If TextBox1.Text = "1" Then
-            TextBox2.Text = "un"
+            TextBox2.Text = "uno"
         End If
 
         If TextBox1.Text = "2" Then
-            TextBox2.Text = "deux"
+            TextBox2.Text = "dos"
         End If
 
         If TextBox1.Text = "3" Then
-            TextBox2.Text = "trois"
+            TextBox2.Text = "tres"
 
         End If
         If TextBox1.Text = "4" Then
-            TextBox2.Text = "quatre"
+            TextBox2.Text = "cuatro"
 
         End If
         If TextBox1.Text = "5" Then
-            TextBox2.Text = "cinq"
+            TextBox2.Text = "cinco"
 
         End If
         If TextBox1.Text = "6" Then
-            TextBox2.Text = "six"
+            TextBox2.Text = "seis"
         End If
         If TextBox1.Text = "7" Then
-            TextBox2.Text = "sept"
+            TextBox2.Text = "siete"
         End If
         If TextBox1.Text = "8" Then
-            TextBox2.Text = "huit"
+            TextBox2.Text = "ocho"
         End If
         If TextBox1.Text = "9" Then
-            TextBox2.Text = "neuf"
+            TextBox2.Text = "nueve"
         End If
         If TextBox1.Text = "10" Then
-            TextBox2.Text = "dix"
+            TextBox2.Text = "diez"
         End If
         If TextBox1.Text = "11" Then
-            TextBox2.Text = "onze"
+            TextBox2.Text = "once"
         End If
         If TextBox1.Text = "12" Then
-            TextBox2.Text = "douze"
+            TextBox2.Text = "doce"
         End If
         If TextBox1.Text = "13" Then
-            TextBox2.Text = "treize"
+            TextBox2.Text = "trece"
         End If
         If TextBox1.Text = "14" Then
-            TextBox2.Text = "quatorze"
+            TextBox2.Text = "catorce"
         End If
 
 
         If TextBox1.Text = "15" Then
-            TextBox2.Text = "quinze"
+            TextBox2.Text = "quince"
         End If
         If TextBox1.Text = "16" Then
-            TextBox2.Text = "seize"
+            TextBox2.Text = "dieciséis"
         End If
         If TextBox1.Text = "17" Then
-            TextBox2.Text = "dix-sept"
+            TextBox2.Text = "diecisiete"
         End If
 
         If TextBox1.Text = "18" Then
-            TextBox2.Text = "dix-huit"
+            TextBox2.Text = "dieciocho"
         End If
         If TextBox1.Text = "19" Then
-            TextBox2.Text = "dix-neuf"
+            TextBox2.Text = "diecinueve"
         End If
         If TextBox1.Text = "20" Then
-            TextBox2.Text = "vingt"
+            TextBox2.Text = "veinte"
         End If
-        ' The words are a fixed table because they follow no single tens-plus-units rule. 21, 31
-        ' to 61 and 71 join with "et", while 81 and 91 use a hyphen. 71 to 79 and 91 to 99 are
-        ' built on the teens (70 + 1 is written "soixante et onze"). Only 80 takes a final "s".
+        ' The words are a fixed table because they follow no single tens-plus-units rule. 16 to 29
+        ' are written as one word ("dieciséis", "veintiuno"), while 31 to 99 join the tens word
+        ' and the unit with "y" (71 is written "setenta y uno"). 100 is "cien".
         If TextBox1.Text = "21" Then
-            TextBox2.Text = "vingt et un"
+            TextBox2.Text = "veintiuno"
         End If
         If TextBox1.Text = "22" Then
-            TextBox2.Text = "vingt-deux"
+            TextBox2.Text = "veintidós"
         End If
         If TextBox1.Text = "23" Then
-            TextBox2.Text = "vingt-trois"
+            TextBox2.Text = "veintitrés"
         End If
         If TextBox1.Text = "24" Then
-            TextBox2.Text = "vingt-quatre"
+            TextBox2.Text = "veinticuatro"
         End If
         If TextBox1.Text = "25" Then
-            TextBox2.Text = "vingt-cinq"
+            TextBox2.Text = "veinticinco"
         End If
         If TextBox1.Text = "26" Then
-            TextBox2.Text = "vingt-six"
+            TextBox2.Text = "veintiséis"
         End If
         If TextBox1.Text = "27" Then
-            TextBox2.Text = "vingt-sept"
+            TextBox2.Text = "veintisiete"
         End If
         If TextBox1.Text = "28" Then
-            TextBox2.Text = "vingt-huit"
+            TextBox2.Text = "veintiocho"
         End If
         If TextBox1.Text = "29" Then
-            TextBox2.Text = "vingt-neuf"
+            TextBox2.Text = "veintinueve"
         End If
         If TextBox1.Text = "30" Then
-            TextBox2.Text = "trente"
+            TextBox2.Text = "treinta"
         End If
 
         If TextBox1.Text = "31" Then
-            TextBox2.Text = "trente et un"
+            TextBox2.Text = "treinta y uno"
         End If
         If TextBox1.Text = "32" Then
-            TextBox2.Text = "trente-deux"
+            TextBox2.Text = "treinta y dos"
         End If
         If TextBox1.Text = "33" Then
-            TextBox2.Text = "trente-trois"
+            TextBox2.Text = "treinta y tres"
         End If
         If TextBox1.Text = "34" Then
-            TextBox2.Text = "trente-quatre"
+            TextBox2.Text = "treinta y cuatro"
         End If
         If TextBox1.Text = "35" Then
-            TextBox2.Text = "trente-cinq"
+            TextBox2.Text = "treinta y cinco"
         End If
         If TextBox1.Text = "36" Then
-            TextBox2.Text = "trente-six"
+            TextBox2.Text = "treinta y seis"
         End If
         If TextBox1.Text = "37" Then
-            TextBox2.Text = "trente-sept"
+            TextBox2.Text = "treinta y siete"
         End If
         If TextBox1.Text = "38" Then
-            TextBox2.Text = "trente-huit"
+            TextBox2.Text = "treinta y ocho"
         End If
         If TextBox1.Text = "39" Then
-            TextBox2.Text = "trente-neuf"
+            TextBox2.Text = "treinta y nueve"
         End If
         If TextBox1.Text = "40" Then
-            TextBox2.Text = "quarante"
+            TextBox2.Text = "cuarenta"
         End If
 
         If TextBox1.Text = "41" Then
-            TextBox2.Text = "quarante et un"
+            TextBox2.Text = "cuarenta y uno"
         End If
         If TextBox1.Text = "42" Then
-            TextBox2.Text = "quarante-deux"
+            TextBox2.Text = "cuarenta y dos"
         End If
         If TextBox1.Text = "43" Then
-            TextBox2.Text = "quarante-trois"
+            TextBox2.Text = "cuarenta y tres"
         End If
         If TextBox1.Text = "44" Then
-            TextBox2.Text = "quarante-quatre  "
+            TextBox2.Text = "cuarenta y cuatro"
         End If
         If TextBox1.Text = "45" Then
-            TextBox2.Text = "quarante-cinq  "
+            TextBox2.Text = "cuarenta y cinco"
         End If
         If TextBox1.Text = "46" Then
-            TextBox2.Text = "quarante-six"
+            TextBox2.Text = "cuarenta y seis"
         End If
         If TextBox1.Text = "47" Then
-            TextBox2.Text = "quarante-sept"
+            TextBox2.Text = "cuarenta y siete"
         End If
         If TextBox1.Text = "48" Then
-            TextBox2.Text = "quarante-huit"
+            TextBox2.Text = "cuarenta y ocho"
         End If
         If TextBox1.Text = "49" Then
-            TextBox2.Text = "quarante-neuf"
+            TextBox2.Text = "cuarenta y nueve"
         End If
         If TextBox1.Text = "50" Then
-            TextBox2.Text = "cinquante"
+            TextBox2.Text = "cincuenta"
         End If
 
         If TextBox1.Text = "51" Then
-            TextBox2.Text = "cinquante et un"
+            TextBox2.Text = "cincuenta y uno"
         End If
         If TextBox1.Text = "52" Then
-            TextBox2.Text = "cinquante-deux"
+            TextBox2.Text = "cincuenta y dos"
         End If
         If TextBox1.Text = "53" Then
-            TextBox2.Text = "cinquante-trois"
+            TextBox2.Text = "cincuenta y tres"
         End If
         If TextBox1.Text = "54" Then
-            TextBox2.Text = "cinquante-quatre"
+            TextBox2.Text = "cincuenta y cuatro"
         End If
         If TextBox1.Text = "55" Then
-            TextBox2.Text = "cinquante-cinq  "
+            TextBox2.Text = "cincuenta y cinco"
         End If
         If TextBox1.Text = "56" Then
-            TextBox2.Text = "cinquante-six"
+            TextBox2.Text = "cincuenta y seis"
         End If
         If TextBox1.Text = "57" Then
-            TextBox2.Text = "cinquante-sept  "
+            TextBox2.Text = "cincuenta y siete"
         End If
         If TextBox1.Text = "58" Then
-            TextBox2.Text = "cinquante-huit  "
+            TextBox2.Text = "cincuenta y ocho"
         End If
         If TextBox1.Text = "59" Then
-            TextBox2.Text = "cinquante-neuf"
+            TextBox2.Text = "cincuenta y nueve"
         End If
         If TextBox1.Text = "60" Then
-            TextBox2.Text = "soixante"
+            TextBox2.Text = "sesenta"
         End If
 
         If TextBox1.Text = "61" Then
-            TextBox2.Text = "soixante et un"
+            TextBox2.Text = "sesenta y uno"
         End If
         If TextBox1.Text = "62" Then
-            TextBox2.Text = "soixante-deux"
+            TextBox2.Text = "sesenta y dos"
         End If
         If TextBox1.Text = "63" Then
-            TextBox2.Text = "soixante-trois"
+            TextBox2.Text = "sesenta y tres"
         End If
         If TextBox1.Text = "64" Then
-            TextBox2.Text = "soixante-quatre"
+            TextBox2.Text = "sesenta y cuatro"
         End If
         If TextBox1.Text = "65" Then
-            TextBox2.Text = "soixante-cinq  "
+            TextBox2.Text = "sesenta y cinco"
         End If
         If TextBox1.Text = "66" Then
-            TextBox2.Text = "soixante-six  "
+            TextBox2.Text = "sesenta y seis"
         End If
         If TextBox1.Text = "67" Then
-            TextBox2.Text = "soixante-sept  "
+            TextBox2.Text = "sesenta y siete"
         End If
         If TextBox1.Text = "68" Then
-            TextBox2.Text = "soixante-huit"
+            TextBox2.Text = "sesenta y ocho"
         End If
         If TextBox1.Text = "69" Then
-            TextBox2.Text = "soixante-neuf"
+            TextBox2.Text = "sesenta y nueve"
         End If
         If TextBox1.Text = "70" Then
-            TextBox2.Text = "soixante-dix"
+            TextBox2.Text = "setenta"
         End If
 
         If TextBox1.Text = "71" Then
-            TextBox2.Text = "soixante et onze"
+            TextBox2.Text = "setenta y uno"
         End If
         If TextBox1.Text = "72" Then
-            TextBox2.Text = "soixante-douze"
+            TextBox2.Text = "setenta y dos"
         End If
         If TextBox1.Text = "73" Then
-            TextBox2.Text = "soixante-treize"
+            TextBox2.Text = "setenta y tres"
         End If
         If TextBox1.Text = "74" Then
-            TextBox2.Text = "soixante-quatorze"
+            TextBox2.Text = "setenta y cuatro"
         End If
         If TextBox1.Text = "75" Then
-            TextBox2.Text = "soixante-quinze"
+            TextBox2.Text = "setenta y cinco"
         End If
         If TextBox1.Text = "76" Then
-            TextBox2.Text = "soixante-seize"
+            TextBox2.Text = "setenta y seis"
         End If
         If TextBox1.Text = "77" Then
-            TextBox2.Text = "soixante-dix-sept"
+            TextBox2.Text = "setenta y siete"
         End If
         If TextBox1.Text = "78" Then
-            TextBox2.Text = "soixante-dix-huit"
+            TextBox2.Text = "setenta y ocho"
         End If
         If TextBox1.Text = "79" Then
-            TextBox2.Text = "soixante-dix-neuf"
+            TextBox2.Text = "setenta y nueve"
         End If
         If TextBox1.Text = "80" Then
-            TextBox2.Text = "quatre-vingts"
+            TextBox2.Text = "ochenta"
         End If
 
         If TextBox1.Text = "81" Then
-            TextBox2.Text = "quatre-vingt-un"
+            TextBox2.Text = "ochenta y uno"
         End If
         If TextBox1.Text = "82" Then
-            TextBox2.Text = "quatre-vingt-deux"
+            TextBox2.Text = "ochenta y dos"
         End If
         If TextBox1.Text = "83" Then
-            TextBox2.Text = "quatre-vingt-trois"
+            TextBox2.Text = "ochenta y tres"
         End If
         If TextBox1.Text = "84" Then
-            TextBox2.Text = "quatre-vingt-quatre"
+            TextBox2.Text = "ochenta y cuatro"
         End If
         If TextBox1.Text = "85" Then
-            TextBox2.Text = "quatre-vingt-cinq"
+            TextBox2.Text = "ochenta y cinco"
         End If
         If TextBox1.Text = "86" Then
-            TextBox2.Text = "quatre-vingt-six"
+            TextBox2.Text = "ochenta y seis"
         End If
         If TextBox1.Text = "87" Then
-            TextBox2.Text = "quatre-vingt-sept"
+            TextBox2.Text = "ochenta y siete"
         End If
         If TextBox1.Text = "88" Then
-            TextBox2.Text = "quatre-vingt-huit"
+            TextBox2.Text = "ochenta y ocho"
         End If
         If TextBox1.Text = "89" Then
-            TextBox2.Text = "quatre-vingt-neuf"
+            TextBox2.Text = "ochenta y nueve"
         End If
         If TextBox1.Text = "90" Then
-            TextBox2.Text = "quatre-vingt-dix"
+            TextBox2.Text = "noventa"
         End If
 
         If TextBox1.Text = "91" Then
-            TextBox2.Text = "quatre-vingt-onze"
+            TextBox2.Text = "noventa y uno"
         End If
         If TextBox1.Text = "92" Then
-            TextBox2.Text = "quatre-vingt-douze"
+            TextBox2.Text = "noventa y dos"
         End If
         If TextBox1.Text = "93" Then
-            TextBox2.Text = "quatre-vingt-treize"
+            TextBox2.Text = "noventa y tres"
         End If
         If TextBox1.Text = "94" Then
-            TextBox2.Text = "quatre-vingt-quatorze"
+            TextBox2.Text = "noventa y cuatro"
         End If
         If TextBox1.Text = "95" Then
-            TextBox2.Text = "quatre-vingt-quinze"
+            TextBox2.Text = "noventa y cinco"
         End If
         If TextBox1.Text = "96" Then
-            TextBox2.Text = "quatre-vingt-seize"
+            TextBox2.Text = "noventa y seis"
         End If
         If TextBox1.Text = "97" Then
-            TextBox2.Text = "quatre-vingt-dix-sept"
+            TextBox2.Text = "noventa y siete"
         End If
         If TextBox1.Text = "98" Then
-            TextBox2.Text = "quatre-vingt-dix-huit"
+            TextBox2.Text = "noventa y ocho"
         End If
         If TextBox1.Text = "99" Then
-            TextBox2.Text = "quatre-vingt-dix-neuf"
+            TextBox2.Text = "noventa y nueve"
         End If
         ' The combo list stops at 100, so this is the last key. A larger number added to the list
         ' would need its own entry here, or it would show the previous word.
         If TextBox1.Text = "100" Then
-            TextBox2.Text = "cent"
+            TextBox2.Text = "cien"
         End If
 
     End Sub

@@ -116,7 +116,7 @@ Public Class UpTo14_40_Question
         ' The upper bound of Next is exclusive, so each number is from 0 to 13.
         Label1.Text = MyRand.Next(0, 14).ToString
         Label3.Text = MyRand.Next(0, 14).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
     End Sub
 
@@ -141,7 +141,7 @@ Public Class UpTo14_40_Question
         StartButton.Enabled = False
         Label1.Text = MyRand.Next(0, 14).ToString
         Label3.Text = MyRand.Next(0, 14).ToString
-        CorrectAnswerTextBox.Text = Label1.Text + Label3.Text
+        CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
     End Sub
 
     Private Sub Label10_Click(sender As Object, e As EventArgs) Handles Label10.Click

@@ -9,3 +9,12 @@ if [ -z "${DISPLAY:-}" ]; then
         sleep 2
     fi
 fi
+# The SQL Server stand-in: the four server names point at this machine, and the server runs in the
+# background unless it is up already.
+if ! grep -q "sqlserver.example" /etc/hosts; then
+    echo "127.0.0.1 sqlserver.example scores-db.example dbserver.example sql.example" >> /etc/hosts
+fi
+if ! (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; then
+    mono "$here/SqlServer/bin/Debug/net48/SqlServer.exe" >/dev/null 2>&1 &
+    for _ in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.2; done
+fi
