@@ -184,14 +184,14 @@ Public Class HighScore
         Else
 
         End If
-        If YourScore.Text >= UserScore.Text Then
+        If Val(YourScore.Text) >= Val(UserScore.Text) Then
             UserScore.Text = YourScore.Text
         End If
 
 
         ' After the step above, a true test there leaves both texts equal, so this test always
         ' repeats that outcome and only picks the branch.
-        If YourScore.Text >= UserScore.Text Then
+        If Val(YourScore.Text) >= Val(UserScore.Text) Then
             ' if you win the speed multiplaciation x9 you register your score
             UserName.Text = UserNameLoggedInLabel.Text
             ChampFlashPage.Show()

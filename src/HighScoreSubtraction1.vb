@@ -142,13 +142,13 @@ Public Class HighScoreSubtraction1
 
         End If
 
-        If YourScore.Text >= UserScore.Text Then
+        If Val(YourScore.Text) >= Val(UserScore.Text) Then
             UserScore.Text = YourScore.Text
 
         End If
 
         ' After the copy above, this test gives the same result as the previous one.
-        If YourScore.Text >= UserScore.Text Then
+        If Val(YourScore.Text) >= Val(UserScore.Text) Then
             UserName.Text = UserNameLoggedInLabel.Text
             ChampsFlashPageSubtraction.Show()
         Else

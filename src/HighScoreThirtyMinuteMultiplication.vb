@@ -34,14 +34,14 @@ Public Class HighScoreThirtyMinuteMultiplication
         End If
 
 
-        If YourScore.Text >= UserScore.Text Then
+        If Val(YourScore.Text) >= Val(UserScore.Text) Then
             UserScore.Text = YourScore.Text
 
         End If
 
         ' After the step above, UserScore equals YourScore whenever the player matched or beat it,
         ' so this repeats that result and a tie counts as a win.
-        If YourScore.Text >= UserScore.Text Then
+        If Val(YourScore.Text) >= Val(UserScore.Text) Then
             UserName.Text = UserNameLoggedInLabel.Text
             TimesTables30MFlashPage.Show()
         Else

@@ -48,19 +48,20 @@ Public Class Level10
         End If
         If IncorrectAnswers.Text = "5" Then
             PictureBox5.Show()
+            Timer1.Stop()
+            PracticeMakesPerfect.Show()
+            Me.Hide()
         End If
 
-        Timer1.Stop()
-        PracticeMakesPerfect.Show()
-        End
         If IAmScore.Text = "20" Then
             Timer1.Stop()
             ButtonNext.Enabled = False
             StartButton.Enabled = False
+            MsgBox("Level complete please go to next level")
+            'go to  next level
+            Master1.Show()
+            Me.Hide()
         End If
-        MsgBox("Level complete please go to next level")
-        'go to  next level
-        Master1.Show()
         'choose two numbers at random and input them into the labels
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
         Label1.Text = MyRand.Next(125, 800).ToString

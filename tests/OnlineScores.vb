@@ -1,0 +1,17 @@
+Imports System.Data.SqlClient
+
+''' <summary>Reads the SQL Server stand-in's catalog, as the program's own connections reach it.</summary>
+Friend Module OnlineScores
+
+    Public Function Scalar(sql As String) As Object
+        Using con As New SqlConnection("Data Source=sqlserver.example; Initial Catalog=MathsTestResults; User ID=test; Password='test'; ")
+            con.Open()
+            Return New SqlCommand(sql, con).ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>The numbers shown by the named labels of a form.</summary>
+    Public Function Numbers(screen As Form, names As IEnumerable(Of String)) As Integer()
+        Return names.Select(Function(name) CInt(screen.Controls.Find(name, True).Single().Text)).ToArray()
+    End Function
+End Module
