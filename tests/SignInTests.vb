@@ -15,6 +15,8 @@ Public Class SignInTests
     Public Sub SignInLeadsThroughConfirmationToTheMenu()
         Database.Fresh("Database1.mdb")
         Using dialogs As New Dialogs
+            MyProject.Forms.MathsForAll = Nothing
+            MyProject.Forms.Confirmation = Nothing
             MyProject.Forms.MainLogin.Show()
             MyProject.Forms.MainLogin.HomeLoginBtn.PerformClick()
             Assert.False(MyProject.Forms.MainLogin.Visible)
