@@ -4,6 +4,7 @@ Public Class AdditionTests
     Public Sub TheLadderMarksRightAndWrongAnswersAndFiveWrongLeadToPractice()
         Using dialogs As New Dialogs
             MyProject.Forms.UpTo6_40_Questions = Nothing
+            MyProject.Forms.PracticeMakesPerfect = Nothing
             MyProject.Forms.Additionvb.Show()
             MyProject.Forms.Additionvb.UpTo6Btn.PerformClick()
             Dim level = MyProject.Forms.UpTo6_40_Questions
