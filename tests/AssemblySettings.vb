@@ -3,6 +3,7 @@ Imports System.Reflection
 ' The forms are shared default instances, so the tests run one at a time.
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 <Assembly: ProgramFolder>
+<Assembly: EnabledScreens>
 
 ''' <summary>
 ''' The forms find their data files as BaseDirectory followed by the file name, as the program's
@@ -19,5 +20,20 @@ Public Class ProgramFolderAttribute
             Dim setup = GetType(AppDomain).GetProperty("SetupInformationNoCopy", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(AppDomain.CurrentDomain)
             CType(setup, AppDomainSetup).ApplicationBase = folder & IO.Path.DirectorySeparatorChar
         End If
+    End Sub
+End Class
+
+''' <summary>
+''' Under Mono a modal window that a test closes from inside its own loop can leave the other
+''' open forms disabled; each test starts with them enabled, as a pupil's next step would.
+''' </summary>
+<AttributeUsage(AttributeTargets.Assembly)>
+Public Class EnabledScreensAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub Before(methodUnderTest As MethodInfo)
+        For Each screen As Form In Application.OpenForms
+            screen.Enabled = True
+        Next
     End Sub
 End Class

@@ -42,6 +42,7 @@ Public Class OnlineScoresTests
     <Fact>
     Public Sub ThePupilsEmailWithAnyKeySignsInAsTrial()
         Using dialogs As New Dialogs
+            MyProject.Forms.Login = Nothing
             Dim login = MyProject.Forms.Login
             login.Show()
             login.txtUserName.Text = "amy"

@@ -3,6 +3,7 @@ Public Class SignInTests
     <Fact>
     Public Sub AnEmptyNameIsRefusedAndLoginStays()
         Using dialogs As New Dialogs
+            MyProject.Forms.Login = Nothing
             MyProject.Forms.Login.Show()
             MyProject.Forms.Login.txtUserName.Text = ""
             MyProject.Forms.Login.SignInBtn.PerformClick()
@@ -15,8 +16,9 @@ Public Class SignInTests
     Public Sub SignInLeadsThroughConfirmationToTheMenu()
         Database.Fresh("Database1.mdb")
         Using dialogs As New Dialogs
-            MyProject.Forms.MathsForAll = Nothing
-            MyProject.Forms.Confirmation = Nothing
+            For Each name In {"MainLogin", "Login", "Confirmation", "MathsForAll"}
+                Screens.Fresh(name)
+            Next
             MyProject.Forms.MainLogin.Show()
             MyProject.Forms.MainLogin.HomeLoginBtn.PerformClick()
             Assert.False(MyProject.Forms.MainLogin.Visible)
