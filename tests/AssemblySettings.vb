@@ -25,7 +25,9 @@ End Class
 
 ''' <summary>
 ''' Under Mono a modal window that a test closes from inside its own loop can leave the other
-''' open forms disabled; each test starts with them enabled, as a pupil's next step would.
+''' open forms disabled; each test starts with them enabled, as a pupil's next step would. The
+''' modal windows a test played are disposed after it, as a closed dialog is not, and one left to
+''' the finalizer fails when the tests' domain is unloaded.
 ''' </summary>
 <AttributeUsage(AttributeTargets.Assembly)>
 Public Class EnabledScreensAttribute
@@ -35,5 +37,12 @@ Public Class EnabledScreensAttribute
         For Each screen As Form In Application.OpenForms
             screen.Enabled = True
         Next
+    End Sub
+
+    Public Overrides Sub After(methodUnderTest As MethodInfo)
+        For Each dialog In Screens.Played
+            dialog.Dispose()
+        Next
+        Screens.Played.Clear()
     End Sub
 End Class

@@ -56,10 +56,8 @@ Public Class MultiplicationTests
             MyProject.Forms.Multiplication.ThirtyMinuteTestBtn.PerformClick()
             Dim testLogin = MyProject.Forms.ThirtyMinuteTestLogin
             Assert.Equal("amy", testLogin.txtUserName.Text)
-            Dim played As ThirtyMinuteTest = Nothing
             Screens.WhenShown(Of ThirtyMinuteTest)(
                 Sub(test)
-                    played = test
                     test.StartButton.PerformClick()
                     Quiz.AnswerRightly(test, 13, Function(a, b) a * b)
                     test.TimerTextBox1.Text = "1"
@@ -67,7 +65,6 @@ Public Class MultiplicationTests
                     test.HighScoresButton.PerformClick()
                 End Sub)
             testLogin.Button1.PerformClick()
-            played.Dispose()
             Assert.Contains(dialogs.Shown, Function(text) text.StartsWith("Time is up"))
 
             Dim highScore = MyProject.Forms.HighScoreThirtyMinuteMultiplication
@@ -117,21 +114,18 @@ Public Class MultiplicationTests
             Next
             MyProject.Forms.Multiplication.Show()
             MyProject.Forms.Multiplication.SpeedTestBtn.PerformClick()
-            Dim played As OnlineTextBox = Nothing
             Screens.WhenShown(Of OnlineTextBox)(
                 Sub(test)
-                    played = test
                     Assert.Equal("amy", test.UserNameLoggedInLabel.Text)
                     test.StartButton.PerformClick()
                     Quiz.AnswerRightly(test, 13, Function(a, b) a * b)
                     Quiz.Answer(test, False)
+                    Assert.Equal("1", test.IncorrectAnswers.Text)
                     test.TimerTextBox1.Text = "99"
                     Screens.WaitFor(Function() test.HighScoreButton.Enabled)
                     test.HighScoreButton.PerformClick()
                 End Sub)
             MyProject.Forms.SpeedTestLogin.Button1.PerformClick()
-            played.Dispose()
-            Assert.Equal("1", played.IncorrectAnswers.Text)
 
             Dim highScore = MyProject.Forms.HighScore
             Assert.True(highScore.Visible)

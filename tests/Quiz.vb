@@ -46,6 +46,9 @@ Friend Module Screens
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>The modal windows played; closing one does not dispose it.</summary>
+    Public ReadOnly Played As New List(Of Form)
+
     ''' <summary>
     ''' Plays a window that the program opens modally, from inside its own loop, once it is up:
     ''' the test's call that opens it returns when the play has closed or hidden it.
@@ -57,6 +60,7 @@ Friend Module Screens
                 Dim shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
                 If shown IsNot Nothing Then
                     watcher.Dispose()
+                    Played.Add(shown)
                     play(shown)
                 End If
             End Sub

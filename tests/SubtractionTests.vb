@@ -108,10 +108,8 @@ Public Class SubtractionTests
             Next
             MyProject.Forms.Subtraction.Show()
             MyProject.Forms.Subtraction.SpeedTestBtn.PerformClick()
-            Dim played As SpeedTestSubtraction = Nothing
             Screens.WhenShown(Of SpeedTestSubtraction)(
                 Sub(test)
-                    played = test
                     test.StartButton.PerformClick()
                     Quiz.AnswerRightly(test, 13, Function(a, b) a - b)
                     test.TimerTextBox1.Text = "99"
@@ -120,8 +118,6 @@ Public Class SubtractionTests
                     test.Close()
                 End Sub)
             MyProject.Forms.SubtractionSpeedTestLogin.Button1.PerformClick()
-            ' A closed dialog is not disposed by closing; left to the finalizer it would fail.
-            played.Dispose()
 
             Dim highScore = MyProject.Forms.HighScoreSubtraction1
             Assert.True(highScore.Visible)
