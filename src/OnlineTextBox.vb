@@ -38,6 +38,10 @@ Public Class OnlineTextBox
         HighScore.UserNameLoggedInLabel.Text = UserNameLoggedInLabel.Text
     End Sub
 
+    Private Function Pictures() As PictureBox()
+        Return {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5}
+    End Function
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         TimerTextBox1.Text = TimerTextBox1.Text + 1
         If TimerTextBox1.Text = "100" Then
@@ -52,7 +56,7 @@ Public Class OnlineTextBox
         IAmScore.Text = "0"
         IncorrectAnswers.Text = "0"
         TimerTextBox1.Text = "0"
-        For Each picture In {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5}
+        For Each picture In Pictures()
             picture.Hide()
         Next
         Timer1.Stop()
@@ -74,8 +78,7 @@ Public Class OnlineTextBox
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
             ' Each mistake shows one more picture, and the fifth ends the test.
-            Dim pictures() As PictureBox = {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5}
-            pictures(IncorrectAnswers.Text - 1).Show()
+            Pictures()(IncorrectAnswers.Text - 1).Show()
             My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
         End If
         If IncorrectAnswers.Text = "5" Then
