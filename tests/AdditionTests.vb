@@ -133,9 +133,7 @@ Public Class AdditionTests
             Screens.ClickOn(champion.Label9)
             Dim leaderboard = MyProject.Forms.InternetGreatestScores
             Assert.True(leaderboard.Visible)
-            ' The board that this champion page posts to: TimesTablesUserName, then 1 to 9.
-            Dim rows = Enumerable.Range(0, 10).Select(Function(i) If(i = 0, "", CStr(i))) _
-                .Select(Function(n) Screens.Part(leaderboard, "TimesTablesUserName" & n).Text & " " & Screens.Part(leaderboard, "TimesTablesSc" & n).Text)
+            Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("TimesTablesUserName", "TimesTablesUserName"), OnlineScores.Column("TimesTablesSc", "TimesTablesSc"))
             Assert.Contains("amy 13", rows)
         End Using
     End Sub

@@ -78,8 +78,7 @@ Public Class MultiplicationTests
             Screens.ClickOn(champion.Label9)
             Dim leaderboard = MyProject.Forms.InternetGreatestScores
             Assert.True(leaderboard.Visible)
-            Dim rows = Enumerable.Range(0, 10).Select(Function(i) If(i = 0, "", CStr(i))) _
-                .Select(Function(n) Screens.Part(leaderboard, "UserName" & n).Text & " " & Screens.Part(leaderboard, "UserScore" & n).Text)
+            Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("UserName", "UserName"), OnlineScores.Column("UserScore", "UserScore"))
             Assert.Contains("amy 13", rows)
         End Using
     End Sub
@@ -141,8 +140,7 @@ Public Class MultiplicationTests
             Screens.ClickOn(champion.Label9)
             Dim leaderboard = MyProject.Forms.InternetGreatestScores
             Assert.True(leaderboard.Visible)
-            Dim rows = Enumerable.Range(0, 10).Select(Function(i) If(i = 0, "", CStr(i))) _
-                .Select(Function(n) Screens.Part(leaderboard, "UserName" & n).Text & " " & Screens.Part(leaderboard, "UserScore" & n).Text)
+            Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("UserName", "UserName"), OnlineScores.Column("UserScore", "UserScore"))
             Assert.Contains("amy 13", rows)
         End Using
     End Sub

@@ -14,8 +14,7 @@ Public Class OnlineScoresTests
                                ({"MCMultipL1", "MCMultipL1Sc", "MCMultipL1Sc", "MCMultipL1Sc"})}
                 ' The top label, then the nine below it numbered on from 1, or from 2 where the top is 1.
                 Dim start = If(table(2).EndsWith("1"), 2, 1)
-                Dim names = {table(2)}.Concat(Enumerable.Range(start, 9).Select(Function(i) table(3) & i))
-                Dim scores = OnlineScores.Numbers(leaderboard, names)
+                Dim scores = OnlineScores.Numbers(leaderboard, OnlineScores.Column(table(2), table(3), start))
                 Assert.Equal(scores.OrderByDescending(Function(s) s), scores)
                 Assert.Equal(CInt(OnlineScores.Scalar("SELECT MAX(" & table(1) & ") FROM " & table(0))), scores(0))
             Next

@@ -132,9 +132,7 @@ Public Class SubtractionTests
             Screens.ClickOn(champion.Label9)
             Dim leaderboard = MyProject.Forms.InternetGreatestScores
             Assert.True(leaderboard.Visible)
-            Dim rows = Enumerable.Range(0, 10).Select(
-                Function(i) Screens.Part(leaderboard, If(i = 0, "UserNameSub", "SUserName" & i)).Text & " " &
-                            Screens.Part(leaderboard, If(i = 0, "UserScoreSub", "SUserScore" & i)).Text)
+            Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("UserNameSub", "SUserName"), OnlineScores.Column("UserScoreSub", "SUserScore"))
             Assert.Contains("amy 13", rows)
         End Using
     End Sub
