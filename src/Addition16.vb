@@ -25,11 +25,23 @@ Public Class Addition16
             IAmScore.Text = IAmScore.Text + 1
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
-            ' Each mistake reveals one more X label, and the fifth ends the round.
-            Crosses()(IncorrectAnswers.Text - 1).Show()
             My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
         End If
+        ' Each mistake reveals one more X label, and the fifth ends the round.
+        If IncorrectAnswers.Text = "1" Then
+            Label9.Show()
+        End If
+        If IncorrectAnswers.Text = "2" Then
+            Label10.Show()
+        End If
+        If IncorrectAnswers.Text = "3" Then
+            Label11.Show()
+        End If
+        If IncorrectAnswers.Text = "4" Then
+            Label12.Show()
+        End If
         If IncorrectAnswers.Text = "5" Then
+            Label13.Show()
             Timer1.Stop()
             PracticeMakesPerfect.Show()
             Me.Hide()
@@ -43,10 +55,6 @@ Public Class Addition16
         End If
         NewSum()
     End Sub
-
-    Private Function Crosses() As Label()
-        Return {Label9, Label10, Label11, Label12, Label13}
-    End Function
 
     Private Sub NewSum()
         Label1.Text = MyRand.Next(0, Largest).ToString
@@ -76,9 +84,11 @@ Public Class Addition16
         IAmScore.Text = "0"
         IncorrectAnswers.Text = "0"
         TimerTextBox1.Text = "180"
-        For Each cross In Crosses()
-            cross.Hide()
-        Next
+        Label9.Hide()
+        Label10.Hide()
+        Label11.Hide()
+        Label12.Hide()
+        Label13.Hide()
         StartButton.Enabled = True
         ButtonNext.Enabled = False
         Timer1.Stop()

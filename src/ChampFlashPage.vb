@@ -37,4 +37,9 @@ Public Class ChampFlashPage
             HomeButton.Show()
         End Try
     End Sub
+
+    Private Sub HomeButton_Click(sender As Object, e As EventArgs) Handles HomeButton.Click
+        MathsForAll.Show()
+        Me.Close()
+    End Sub
 End Class

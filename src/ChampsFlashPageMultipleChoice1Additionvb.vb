@@ -60,4 +60,9 @@ Public Class ChampsFlashPageMultipleChoice1Additionvb
         Me.LabelScore3.Text = additionLevel1HighScore.YourScore.Text
         Me.LabelScore1.Text = additionLevel1HighScore.YourScore.Text
     End Sub
+
+    Private Sub HomeButton_Click(sender As System.Object, e As System.EventArgs) Handles HomeButton.Click
+        MathsForAll.Show()
+        Me.Close()
+    End Sub
 End Class

@@ -14,20 +14,28 @@ Public Class Master1
         Button1_Click(Nothing, Nothing)
     End Sub
 
-    Private Function Pictures() As PictureBox()
-        Return {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5}
-    End Function
-
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
         If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
             IAmScore.Text = IAmScore.Text + 1
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
-            ' Each mistake reveals one more picture, and the fifth ends the test.
-            Pictures()(IncorrectAnswers.Text - 1).Show()
             My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
         End If
+        ' Each mistake reveals one more picture, and the fifth ends the test.
+        If IncorrectAnswers.Text = "1" Then
+            PictureBox1.Show()
+        End If
+        If IncorrectAnswers.Text = "2" Then
+            PictureBox2.Show()
+        End If
+        If IncorrectAnswers.Text = "3" Then
+            PictureBox3.Show()
+        End If
+        If IncorrectAnswers.Text = "4" Then
+            PictureBox4.Show()
+        End If
         If IncorrectAnswers.Text = "5" Then
+            PictureBox5.Show()
             Timer1.Stop()
             PracticeMakesPerfect.Show()
             Me.Hide()
@@ -71,9 +79,11 @@ Public Class Master1
         IAmScore.Text = "0"
         IncorrectAnswers.Text = "0"
         TimerTextBox1.Text = "170"
-        For Each picture In Pictures()
-            picture.Hide()
-        Next
+        PictureBox1.Hide()
+        PictureBox2.Hide()
+        PictureBox3.Hide()
+        PictureBox4.Hide()
+        PictureBox5.Hide()
         Timer1.Stop()
         StartButton.Enabled = True
         ButtonNext.Enabled = False

@@ -38,10 +38,6 @@ Public Class OnlineTextBox
         HighScore.UserNameLoggedInLabel.Text = UserNameLoggedInLabel.Text
     End Sub
 
-    Private Function Pictures() As PictureBox()
-        Return {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5}
-    End Function
-
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         TimerTextBox1.Text = TimerTextBox1.Text + 1
         If TimerTextBox1.Text = "100" Then
@@ -56,9 +52,11 @@ Public Class OnlineTextBox
         IAmScore.Text = "0"
         IncorrectAnswers.Text = "0"
         TimerTextBox1.Text = "0"
-        For Each picture In Pictures()
-            picture.Hide()
-        Next
+        PictureBox1.Hide()
+        PictureBox2.Hide()
+        PictureBox3.Hide()
+        PictureBox4.Hide()
+        PictureBox5.Hide()
         Timer1.Stop()
         StartButton.Enabled = True
         ButtonNext.Enabled = False
@@ -77,11 +75,23 @@ Public Class OnlineTextBox
             IAmScore.Text = IAmScore.Text + 1
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
-            ' Each mistake shows one more picture, and the fifth ends the test.
-            Pictures()(IncorrectAnswers.Text - 1).Show()
             My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
         End If
+        ' Each mistake shows one more picture, and the fifth ends the test.
+        If IncorrectAnswers.Text = "1" Then
+            PictureBox1.Show()
+        End If
+        If IncorrectAnswers.Text = "2" Then
+            PictureBox2.Show()
+        End If
+        If IncorrectAnswers.Text = "3" Then
+            PictureBox3.Show()
+        End If
+        If IncorrectAnswers.Text = "4" Then
+            PictureBox4.Show()
+        End If
         If IncorrectAnswers.Text = "5" Then
+            PictureBox5.Show()
             Timer1.Stop()
             PracticeMakesPerfect.Show()
             Me.Hide()
@@ -92,7 +102,6 @@ Public Class OnlineTextBox
 
     Private Sub HighScoreButton_Click(sender As System.Object, e As System.EventArgs) Handles HighScoreButton.Click
         ShowHighScore()
-        Me.Hide()
     End Sub
 
     Private Sub PictureBox9_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox9.Click

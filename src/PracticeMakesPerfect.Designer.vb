@@ -48,7 +48,7 @@ Partial Class PracticeMakesPerfect
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.MediumBlue
-        Me.ClientSize = New System.Drawing.Size(400, 140)
+        Me.ClientSize = New System.Drawing.Size(400, 190)
         Me.Controls.Add(Me.HomeBtn)
         Me.Controls.Add(Me.MessageLabel)
         Me.Name = "PracticeMakesPerfect"

@@ -19,9 +19,7 @@ Public Class SpeedTestLogin
         If txtUserLocation.Text = "" Then
             MsgBox("If your location is showing blank you need to restart the software because you have been showing idle to long")
         End If
-        Dim Sp As OnlineTextBox
-        Sp = New OnlineTextBox
-        Sp.ShowDialog()
+        OnlineTextBox.Show()
 
     End Sub
 

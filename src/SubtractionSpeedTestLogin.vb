@@ -34,10 +34,6 @@ Public Class SubtractionSpeedTestLogin
 
         ' If everything is fine
         '
-        Button1.Enabled = False
-        ' ShowDialog blocks until the test window closes, so the next line runs only after that.
-        Dim ff1 As New SpeedTestSubtraction
-        ff1.ShowDialog()
         SpeedTestSubtraction.Show()
     End Sub
 

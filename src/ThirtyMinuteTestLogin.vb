@@ -58,9 +58,7 @@ Public Class ThirtyMinuteTestLogin
 
         End If
 
-        Dim mytest As New ThirtyMinuteTest
-        ' ShowDialog is modal, so this handler waits until the test form closes.
-        mytest.ShowDialog()
+        ThirtyMinuteTest.Show()
 
     End Sub
 End Class

@@ -53,4 +53,8 @@ Public Class TimesTables30MFlashPage
         End Try
     End Sub
 
+    Private Sub HomeButton_Click(sender As Object, e As EventArgs) Handles HomeButton.Click
+        MathsForAll.Show()
+        Me.Close()
+    End Sub
 End Class

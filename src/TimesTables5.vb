@@ -16,10 +16,6 @@ Public Class TimesTables5
         CheckBox2.Checked = TimesTable4.CheckBox2.Checked
     End Sub
 
-    Private Function Pictures() As PictureBox()
-        Return {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5}
-    End Function
-
     Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
         Multiplication.Close()
         TimerTextBox1.Enabled = False
@@ -42,11 +38,23 @@ Public Class TimesTables5
             IAmScore.Text = IAmScore.Text + 1
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1
-            ' Each mistake shows one more picture, and the fifth ends the round.
-            Pictures()(IncorrectAnswers.Text - 1).Show()
             My.Computer.Audio.Play(My.Resources.Resources1.Randomize24, AudioPlayMode.WaitToComplete)
         End If
+        ' Each mistake shows one more picture, and the fifth ends the round.
+        If IncorrectAnswers.Text = "1" Then
+            PictureBox1.Show()
+        End If
+        If IncorrectAnswers.Text = "2" Then
+            PictureBox2.Show()
+        End If
+        If IncorrectAnswers.Text = "3" Then
+            PictureBox3.Show()
+        End If
+        If IncorrectAnswers.Text = "4" Then
+            PictureBox4.Show()
+        End If
         If IncorrectAnswers.Text = "5" Then
+            PictureBox5.Show()
             Timer1.Stop()
             PracticeMakesPerfect.Show()
             Me.Hide()
@@ -78,9 +86,11 @@ Public Class TimesTables5
         IAmScore.Text = "0"
         IncorrectAnswers.Text = "0"
         TimerTextBox1.Text = "90"
-        For Each picture In Pictures()
-            picture.Hide()
-        Next
+        PictureBox1.Hide()
+        PictureBox2.Hide()
+        PictureBox3.Hide()
+        PictureBox4.Hide()
+        PictureBox5.Hide()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -137,4 +137,59 @@ Public Class AdditionTests
             Assert.Contains("amy 13", rows)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ALosingGameScoreKeepsTheLeaderAndTheGameOnShow()
+        Database.Fresh("Database1.mdb")
+        Using dialogs As New Dialogs
+            Screens.Fresh("AddingGame")
+            Screens.Fresh("additionLevel1HighScore")
+            Dim game = MyProject.Forms.AddingGame
+            game.Show()
+            game.StartButton.PerformClick()
+            Quiz.AnswerRightly(game, 3)
+            game.TimerTextBox1.Text = "99"
+            Screens.WaitFor(Function() game.HighScoreButton.Enabled)
+            game.HighScoreButton.PerformClick()
+            MyProject.Forms.additionLevel1HighScore.Button1.PerformClick()
+            Assert.Contains("You loose this time have another go", dialogs.Shown)
+            Assert.Equal({"mia", CObj(12L)}, Database.Row("Database1.mdb", "SELECT MChoiceAddition1UserName, MChoiceAddition1UserScore FROM tblContacts"))
+            Assert.True(game.Visible)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("Addition16")>
+    <InlineData("Master1")>
+    <InlineData("TimesTables5")>
+    <InlineData("OnlineTextBox")>
+    Public Sub AReopenedLevelTakesASixthWrongAnswer(levelName As String)
+        Using dialogs As New Dialogs
+            Dim level = Screens.Fresh(levelName)
+            level.Show()
+            CType(Screens.Part(level, "StartButton"), Button).PerformClick()
+            For i = 1 To 5
+                Quiz.Answer(level, False)
+            Next
+            Assert.False(level.Visible)
+            level.Show()
+            Quiz.Answer(level, False)
+            Assert.Equal("6", Screens.Part(level, "IncorrectAnswers").Text)
+            Assert.True(level.Visible)
+            level.Hide()
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("ChampFlashPage")>
+    <InlineData("ChampsFlashPageMultipleChoice1Additionvb")>
+    <InlineData("TimesTables30MFlashPage")>
+    Public Sub AChampionPagesHomeLeadsToTheMenu(pageName As String)
+        Dim page = Screens.Fresh(pageName)
+        page.Show()
+        MyProject.Forms.MathsForAll.Hide()
+        Screens.ClickOn(Screens.Part(page, "HomeButton"))
+        Assert.True(page.IsDisposed)
+        Assert.True(MyProject.Forms.MathsForAll.Visible)
+    End Sub
 End Class

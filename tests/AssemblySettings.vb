@@ -3,7 +3,6 @@ Imports System.Reflection
 ' The forms are shared default instances, so the tests run one at a time.
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 <Assembly: ProgramFolder>
-<Assembly: EnabledScreens>
 
 ''' <summary>
 ''' The forms find their data files as BaseDirectory followed by the file name, as the program's
@@ -20,29 +19,5 @@ Public Class ProgramFolderAttribute
             Dim setup = GetType(AppDomain).GetProperty("SetupInformationNoCopy", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(AppDomain.CurrentDomain)
             CType(setup, AppDomainSetup).ApplicationBase = folder & IO.Path.DirectorySeparatorChar
         End If
-    End Sub
-End Class
-
-''' <summary>
-''' Under Mono a modal window that a test closes from inside its own loop can leave the other
-''' open forms disabled; each test starts with them enabled, as a pupil's next step would. The
-''' modal windows a test played are disposed after it, as a closed dialog is not, and one left to
-''' the finalizer fails when the tests' domain is unloaded.
-''' </summary>
-<AttributeUsage(AttributeTargets.Assembly)>
-Public Class EnabledScreensAttribute
-    Inherits Xunit.Sdk.BeforeAfterTestAttribute
-
-    Public Overrides Sub Before(methodUnderTest As MethodInfo)
-        For Each screen As Form In Application.OpenForms
-            screen.Enabled = True
-        Next
-    End Sub
-
-    Public Overrides Sub After(methodUnderTest As MethodInfo)
-        For Each dialog In Screens.Played
-            dialog.Dispose()
-        Next
-        Screens.Played.Clear()
     End Sub
 End Class

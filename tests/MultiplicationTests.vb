@@ -49,22 +49,22 @@ Public Class MultiplicationTests
         Database.Fresh("Database1.mdb")
         Using dialogs As New Dialogs
             MyProject.Forms.MathsForAll.UsersEmailAddress.Text = "pupil@school.example"
-            For Each name In {"ThirtyMinuteTestLogin", "HighScoreThirtyMinuteMultiplication", "TimesTables30MFlashPage", "InternetGreatestScores"}
+            For Each name In {"ThirtyMinuteTestLogin", "ThirtyMinuteTest", "HighScoreThirtyMinuteMultiplication", "TimesTables30MFlashPage", "InternetGreatestScores"}
                 Screens.Fresh(name)
             Next
             MyProject.Forms.Multiplication.Show()
             MyProject.Forms.Multiplication.ThirtyMinuteTestBtn.PerformClick()
             Dim testLogin = MyProject.Forms.ThirtyMinuteTestLogin
             Assert.Equal("amy", testLogin.txtUserName.Text)
-            Screens.WhenShown(Of ThirtyMinuteTest)(
-                Sub(test)
-                    test.StartButton.PerformClick()
-                    Quiz.AnswerRightly(test, 13, Function(a, b) a * b)
-                    test.TimerTextBox1.Text = "1"
-                    Screens.WaitFor(Function() test.HighScoresButton.Enabled)
-                    test.HighScoresButton.PerformClick()
-                End Sub)
             testLogin.Button1.PerformClick()
+            Dim test = MyProject.Forms.ThirtyMinuteTest
+            Assert.True(test.Visible)
+            test.StartButton.PerformClick()
+            Quiz.AnswerRightly(test, 13, Function(a, b) a * b)
+            test.TimerTextBox1.Text = "1"
+            Screens.WaitFor(Function() test.HighScoresButton.Enabled)
+            test.HighScoresButton.PerformClick()
+            Assert.False(test.Visible)
             Assert.Contains(dialogs.Shown, Function(text) text.StartsWith("Time is up"))
 
             Dim highScore = MyProject.Forms.HighScoreThirtyMinuteMultiplication
@@ -80,6 +80,9 @@ Public Class MultiplicationTests
             Assert.True(leaderboard.Visible)
             Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("UserName", "UserName"), OnlineScores.Column("UserScore", "UserScore"))
             Assert.Contains("amy 13", rows)
+            leaderboard.Button1.PerformClick()
+            Assert.True(MyProject.Forms.MathsForAll.Visible)
+            Assert.True(MyProject.Forms.MathsForAll.Enabled)
         End Using
     End Sub
 
@@ -108,23 +111,23 @@ Public Class MultiplicationTests
         Database.Fresh("Database1.mdb")
         Using dialogs As New Dialogs
             MyProject.Forms.MathsForAll.UsersEmailAddress.Text = "pupil@school.example"
-            For Each name In {"Multiplication", "SpeedTestLogin", "HighScore", "ChampFlashPage", "InternetGreatestScores"}
+            For Each name In {"Multiplication", "SpeedTestLogin", "OnlineTextBox", "HighScore", "ChampFlashPage", "InternetGreatestScores"}
                 Screens.Fresh(name)
             Next
             MyProject.Forms.Multiplication.Show()
             MyProject.Forms.Multiplication.SpeedTestBtn.PerformClick()
-            Screens.WhenShown(Of OnlineTextBox)(
-                Sub(test)
-                    Assert.Equal("amy", test.UserNameLoggedInLabel.Text)
-                    test.StartButton.PerformClick()
-                    Quiz.AnswerRightly(test, 13, Function(a, b) a * b)
-                    Quiz.Answer(test, False)
-                    Assert.Equal("1", test.IncorrectAnswers.Text)
-                    test.TimerTextBox1.Text = "99"
-                    Screens.WaitFor(Function() test.HighScoreButton.Enabled)
-                    test.HighScoreButton.PerformClick()
-                End Sub)
             MyProject.Forms.SpeedTestLogin.Button1.PerformClick()
+            Dim test = MyProject.Forms.OnlineTextBox
+            Assert.True(test.Visible)
+            Assert.Equal("amy", test.UserNameLoggedInLabel.Text)
+            test.StartButton.PerformClick()
+            Quiz.AnswerRightly(test, 13, Function(a, b) a * b)
+            Quiz.Answer(test, False)
+            Assert.Equal("1", test.IncorrectAnswers.Text)
+            test.TimerTextBox1.Text = "99"
+            Screens.WaitFor(Function() test.HighScoreButton.Enabled)
+            test.HighScoreButton.PerformClick()
+            Assert.False(test.Visible)
 
             Dim highScore = MyProject.Forms.HighScore
             Assert.True(highScore.Visible)
@@ -142,6 +145,23 @@ Public Class MultiplicationTests
             Assert.True(leaderboard.Visible)
             Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("UserName", "UserName"), OnlineScores.Column("UserScore", "UserScore"))
             Assert.Contains("amy 13", rows)
+            leaderboard.Button1.PerformClick()
+            Assert.True(MyProject.Forms.MathsForAll.Visible)
+            Assert.True(MyProject.Forms.MathsForAll.Enabled)
+
+            ' Played again from the menu, five wrong answers lead back to it.
+            MyProject.Forms.MathsForAll.MultiplicationBtn.PerformClick()
+            MyProject.Forms.Multiplication.SpeedTestBtn.PerformClick()
+            MyProject.Forms.SpeedTestLogin.Button1.PerformClick()
+            test.Button1.PerformClick()
+            test.StartButton.PerformClick()
+            For i = 1 To 5
+                Quiz.Answer(test, False)
+            Next
+            Assert.False(test.Visible)
+            MyProject.Forms.PracticeMakesPerfect.HomeBtn.PerformClick()
+            Assert.True(MyProject.Forms.MathsForAll.Visible)
+            Assert.True(MyProject.Forms.MathsForAll.Enabled)
         End Using
     End Sub
 End Class

@@ -46,27 +46,6 @@ Friend Module Screens
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>The modal windows played; closing one does not dispose it.</summary>
-    Public ReadOnly Played As New List(Of Form)
-
-    ''' <summary>
-    ''' Plays a window that the program opens modally, from inside its own loop, once it is up:
-    ''' the test's call that opens it returns when the play has closed or hidden it.
-    ''' </summary>
-    Public Sub WhenShown(Of T As Form)(play As Action(Of T))
-        Dim watcher As New Timer With {.Interval = 50}
-        AddHandler watcher.Tick,
-            Sub()
-                Dim shown = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible AndAlso f.Modal)
-                If shown IsNot Nothing Then
-                    watcher.Dispose()
-                    Played.Add(shown)
-                    play(shown)
-                End If
-            End Sub
-        watcher.Start()
-    End Sub
-
     ''' <summary>Lets the forms' timers run until the condition holds, for at most a few seconds.</summary>
     Public Sub WaitFor(condition As Func(Of Boolean))
         Dim deadline = DateTime.Now.AddSeconds(5)

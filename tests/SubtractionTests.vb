@@ -108,16 +108,14 @@ Public Class SubtractionTests
             Next
             MyProject.Forms.Subtraction.Show()
             MyProject.Forms.Subtraction.SpeedTestBtn.PerformClick()
-            Screens.WhenShown(Of SpeedTestSubtraction)(
-                Sub(test)
-                    test.StartButton.PerformClick()
-                    Quiz.AnswerRightly(test, 13, Function(a, b) a - b)
-                    test.TimerTextBox1.Text = "99"
-                    Screens.WaitFor(Function() test.HighScoreButton.Enabled)
-                    test.HighScoreButton.PerformClick()
-                    test.Close()
-                End Sub)
             MyProject.Forms.SubtractionSpeedTestLogin.Button1.PerformClick()
+            Dim test = MyProject.Forms.SpeedTestSubtraction
+            Assert.True(test.Visible)
+            test.StartButton.PerformClick()
+            Quiz.AnswerRightly(test, 13, Function(a, b) a - b)
+            test.TimerTextBox1.Text = "99"
+            Screens.WaitFor(Function() test.HighScoreButton.Enabled)
+            test.HighScoreButton.PerformClick()
 
             Dim highScore = MyProject.Forms.HighScoreSubtraction1
             Assert.True(highScore.Visible)
@@ -134,6 +132,16 @@ Public Class SubtractionTests
             Assert.True(leaderboard.Visible)
             Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("UserNameSub", "SUserName"), OnlineScores.Column("UserScoreSub", "SUserScore"))
             Assert.Contains("amy 13", rows)
+            leaderboard.Button1.PerformClick()
+            Assert.False(test.Visible)
+            Assert.True(MyProject.Forms.MathsForAll.Visible)
+            Assert.True(MyProject.Forms.MathsForAll.Enabled)
+
+            ' The same login starts the test again from the menu.
+            MyProject.Forms.MathsForAll.SubtractionBtn.PerformClick()
+            MyProject.Forms.Subtraction.SpeedTestBtn.PerformClick()
+            MyProject.Forms.SubtractionSpeedTestLogin.Button1.PerformClick()
+            Assert.True(test.Visible)
         End Using
     End Sub
 
