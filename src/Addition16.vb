@@ -99,4 +99,9 @@ Public Class Addition16
         MathsForAll.Show()
         Me.Hide()
     End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        MathsForAll.Show()
+        Me.Close()
+    End Sub
 End Class

@@ -1432,7 +1432,7 @@ Public Class CapitalsOfTheWorld
         If Country.Text = "San Marino" Then
             PictureBox2.Image = My.Resources.Resources1.San_Marino
         End If
-        If Country.Text = "Sao Tome & Principe" Then
+        If Country.Text = "Saotome & Principe" Then
             PictureBox2.Image = My.Resources.Resources1.Sao_Tome_and_Principe
         End If
         If Country.Text = "Saudi Arabia" Then

@@ -37,6 +37,7 @@ Partial Class ThirtyMinuteTest
         Me.TimerTextBox1 = New System.Windows.Forms.TextBox()
         Me.ButtonNext = New System.Windows.Forms.Button()
         Me.StartButton = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
         Me.CorrectAnswerTextBox = New System.Windows.Forms.TextBox()
         Me.UserAnswerTextBox = New System.Windows.Forms.TextBox()
         Me.IAmScore = New System.Windows.Forms.Label()
@@ -195,6 +196,15 @@ Partial Class ThirtyMinuteTest
         Me.StartButton.TabIndex = 166
         Me.StartButton.Text = "StartButton"
         Me.StartButton.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(129, 116)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(75, 22)
+        Me.Button4.TabIndex = 204
+        Me.Button4.Text = "Pause"
+        Me.Button4.UseVisualStyleBackColor = True
         '
         'CorrectAnswerTextBox
         '
@@ -371,6 +381,7 @@ Partial Class ThirtyMinuteTest
         Me.Controls.Add(Me.TimerTextBox1)
         Me.Controls.Add(Me.ButtonNext)
         Me.Controls.Add(Me.StartButton)
+        Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.CorrectAnswerTextBox)
         Me.Controls.Add(Me.UserAnswerTextBox)
         Me.Controls.Add(Me.IAmScore)
@@ -407,6 +418,7 @@ Partial Class ThirtyMinuteTest
     Friend WithEvents TimerTextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents ButtonNext As System.Windows.Forms.Button
     Friend WithEvents StartButton As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents CorrectAnswerTextBox As System.Windows.Forms.TextBox
     Friend WithEvents UserAnswerTextBox As System.Windows.Forms.TextBox
     Friend WithEvents IAmScore As System.Windows.Forms.Label

@@ -184,7 +184,7 @@ Public Class ThirtyMinuteTest
         MsgBox("This short test will show questions in the times table up to 12. The test will last 30 minutes and you can pause the test if you need a break.")
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         'Pause the timer disable the button next to allow the pause 
 
         Timer1.Stop()

@@ -104,4 +104,32 @@ Public Class TimesTables5
         Multiplication.Show()
         Me.Hide()
     End Sub
+
+    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
+        Additionvb.Show()
+        Timer1.Stop()
+        Multiplication.Close()
+        Me.Close()
+    End Sub
+
+    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
+        CapitalsOfTheWorld.Show()
+        Multiplication.Close()
+        Timer1.Stop()
+        Me.Close()
+    End Sub
+
+    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
+        Subtraction.Show()
+        Multiplication.Close()
+        Timer1.Stop()
+        Me.Close()
+    End Sub
+
+    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
+        Planets.Show()
+        Multiplication.Close()
+        Timer1.Stop()
+        Me.Close()
+    End Sub
 End Class

@@ -86,6 +86,27 @@ Public Class MultiplicationTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PauseStopsTheThirtyMinuteClockAndStartResumesIt()
+        Using dialogs As New Dialogs
+            Dim test = CType(Screens.Fresh("ThirtyMinuteTest"), ThirtyMinuteTest)
+            test.Show()
+            test.StartButton.PerformClick()
+            Screens.WaitFor(Function() test.TimerTextBox1.Text <> "1800")
+            test.Button4.PerformClick()
+            Assert.False(test.ButtonNext.Enabled)
+            Dim paused = test.TimerTextBox1.Text
+            Threading.Thread.Sleep(1500)
+            Application.DoEvents()
+            Assert.Equal(paused, test.TimerTextBox1.Text)
+            test.StartButton.PerformClick()
+            Assert.True(test.ButtonNext.Enabled)
+            Screens.WaitFor(Function() test.TimerTextBox1.Text <> paused)
+            Assert.Equal(CInt(paused) - 1, CInt(test.TimerTextBox1.Text))
+            test.Hide()
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("HighScoreThirtyMinuteMultiplication", "SELECT ThirtyMinuteTimesTableUserScore FROM tblContacts", "9", 12L)>
     <InlineData("HighScoreThirtyMinuteMultiplication", "SELECT ThirtyMinuteTimesTableUserScore FROM tblContacts", "30", 30L)>

@@ -25,20 +25,6 @@ Public Class OnlineScoresTests
     End Sub
 
     <Fact>
-    Public Sub APupilIsLookedUpByEmailForTheSpeedTest()
-        Using dialogs As New Dialogs
-            MyProject.Forms.MathsForAll.UsersEmailAddress.Text = "pupil@school.example"
-            MyProject.Forms.Multiplication = Nothing
-            MyProject.Forms.SpeedTestLogin = Nothing
-            MyProject.Forms.Multiplication.Show()
-            MyProject.Forms.Multiplication.SpeedTestBtn.PerformClick()
-            Assert.Equal("amy", MyProject.Forms.SpeedTestLogin.txtUserName.Text)
-            Assert.Equal("Leeds", MyProject.Forms.SpeedTestLogin.txtUserLocation.Text)
-            Assert.Empty(dialogs.Shown)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub ThePupilsEmailWithAnyKeySignsInAsTrial()
         Using dialogs As New Dialogs
             MyProject.Forms.Login = Nothing

@@ -39,8 +39,8 @@ Public Class SpellingTests
             cover.Button1.PerformClick()
             Dim audio = MyProject.Forms.SpellingList6
             Assert.True(audio.Visible)
-            ' A second of the test's clock passes in a tenth of one here.
-            audio.Timer1.Interval = 100
+            ' A second of the test's clock passes in a fiftieth of one here.
+            audio.Timer1.Interval = 20
             Using speech As New Speech(Function() audio.TimerTextBox.Text)
                 audio.TimerButton.PerformClick()
                 Screens.WaitFor(Function() audio.ButtonGrade.Enabled)

@@ -53,6 +53,23 @@ Public Class WorldTests
     End Sub
 
     <Fact>
+    Public Sub NextCountryGivesSaoTomeItsOwnFlag()
+        Database.Fresh("Capitals4.accdb")
+        Using dialogs As New Dialogs
+            Dim capitals = CType(Screens.Fresh("CapitalsOfTheWorld"), CapitalsOfTheWorld)
+            capitals.Show()
+            While capitals.Country.Text <> "San Marino"
+                capitals.Button1.PerformClick()
+            End While
+            Dim flag = capitals.PictureBox2.Image
+            capitals.Button1.PerformClick()
+            Assert.Equal("Saotome & Principe", capitals.Country.Text)
+            Assert.NotSame(flag, capitals.PictureBox2.Image)
+            capitals.Hide()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub APlanetsNameIsSpokenAndItsDescriptionShown()
         MyProject.Forms.Planets = Nothing
         MyProject.Forms.MathsForAll.Show()
