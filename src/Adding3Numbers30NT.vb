@@ -104,8 +104,8 @@ Public Class Adding3Numbers30NT
         Dim found(49) As Boolean
         Dim nr As Integer
         Dim index As Integer = 0
-        ' The loop body runs only once, so randoms holds one digit from 1 to 9 and all three
-        ' labels show it, for example 4 + 4 + 4 = 12.
+        ' The loop body runs three times, so randoms holds three different digits from 1 to 9
+        ' and each label shows one of them.
         Do
             Do
                 nr = rand.Next(1, 10)
@@ -113,14 +113,14 @@ Public Class Adding3Numbers30NT
             randoms(index) = nr
             found(nr) = True
             index += 1
-        Loop While index <= 0
-        Label1.Text = (String.Join(",", randoms).TrimEnd(","))
-        Label3.Text = (String.Join(",", randoms).TrimEnd(","))
-        Label14.Text = (String.Join(",", randoms).TrimEnd(","))
+        Loop While index <= 2
+        Label1.Text = randoms(0).ToString
+        Label3.Text = randoms(1).ToString
+        Label14.Text = randoms(2).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text) + CDbl(Label14.Text)
     End Sub
     Private rand As New Random
-    Dim randoms(0) As Integer
+    Dim randoms(2) As Integer
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Additionvb.Show()
         Me.Close()
