@@ -142,6 +142,7 @@ Public Class additionLevel1HighScore
             myrow.Item("MChoiceAddition1UserName") = UserName.Text
             myrow.Item("MChoiceAddition1UserScore") = UserScore.Text
             ds.Tables("database1").Rows.Add(myrow)
+            MaxRows = MaxRows + 1
 
             da.Update(ds, "database1")
             MsgBox("New user added to the Database")
@@ -153,6 +154,7 @@ Public Class additionLevel1HighScore
     End Sub
 
     Private Sub BtnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdate.Click
+        If inc = -1 Then Exit Sub
 
         Dim cb As OleDbCommandBuilder
 
@@ -168,6 +170,7 @@ Public Class additionLevel1HighScore
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        If inc = -1 Then Exit Sub
 
         If MessageBox.Show("Do you really want to Delete this Record?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.No Then
             MsgBox("Operation Cancelled")
