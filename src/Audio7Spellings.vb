@@ -214,10 +214,10 @@ Public Class Audio7Spellings
         'only once you load a table
 
         cmd = New OleDbCommandBuilder(da)
-        ' Each click copies the words into the last row and then into row 0, leaving inc at 0.
+        ' Each click copies the words into row 0, leaving inc at 0.
         ' With a single row, a second click shows the message but still writes row 0.
         If inc <> (MaxRows - 1) Then
-            inc = MaxRows - 1
+            inc = 0
             NavigateRecords()
         Else
             MsgBox("No More Rows")
