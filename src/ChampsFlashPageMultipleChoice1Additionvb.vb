@@ -48,9 +48,9 @@ Public Class ChampsFlashPageMultipleChoice1Additionvb
         Me.UserNameLoggedinLabel.Text = additionLevel1HighScore.UserNameLoggedInLabel.Text
 
 
-        ' An empty location leaves AreaLabel with its designer text "score", and that text is what
-        ' gets saved as the location.
+        ' An empty location clears AreaLabel, so an empty location is what gets saved.
         If addingGameLogin.txtUserLocation.Text = "" Then
+            Me.AreaLabel.Text = ""
         Else
             Me.AreaLabel.Text = addingGameLogin.txtUserLocation.Text
         End If
