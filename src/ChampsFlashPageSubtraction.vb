@@ -24,13 +24,13 @@ Public Class ChampsFlashPageSubtraction
         Try
             Using client = New Net.WebClient()
                 Using stream = client.OpenRead("http://www.google.com") ' Try and open a remote address (Google)
-                    Return MsgBox("CONNECTED")
+                    Return True.ToString()
                 End Using
             End Using
 
         Catch
 
-            Return False
+            Return False.ToString()
         End Try
     End Function
     Private Sub Label9_Click(sender As Object, e As EventArgs) Handles Label9.Click
