@@ -25,8 +25,10 @@ Public Class Circles
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The text is converted to a number, reduced, and stored back as text. Starting from the
         ' designer value "14", tick 1 gives "13" (nothing shown) and tick 2 gives "12". Text that
-        ' is not numeric throws here.
-        TextBox1.Text = TextBox1.Text - "1"
+        ' is not numeric skips the tick.
+        Dim count As Double
+        If Not Double.TryParse(TextBox1.Text, count) Then Return
+        TextBox1.Text = (count - 1).ToString()
         If TextBox1.Text = "12" Then
             PictureBox1.Show()
         End If
