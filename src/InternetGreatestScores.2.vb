@@ -13,7 +13,7 @@ Partial Public Class InternetGreatestScores
     ''' </summary>
     Private Sub InternetGreatestScores_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
-        ' The refresh button stays hidden unless the outer Catch below shows it.
+        ' The refresh button stays hidden unless a Catch below shows it.
         refreshBtn.Hide()
         ' The logged-in name is taken from the main menu form's label when the form loads, not
         ' passed in.
@@ -33,11 +33,12 @@ Partial Public Class InternetGreatestScores
             da.Fill(ds, "Users")
             'close connection
             con.Close()
-            ' Every table needs at least ten rows, because rows 0 to 9 are read without checking
-            ' MaxRows.
+            ' Rows 0 to 9 are read without checking MaxRows; a missing row ends that board's
+            ' labels.
             MaxRows = ds.Tables("Users").Rows.Count
             inc = -1
             'display the first record
+            Try
             UserName.Text = ds.Tables("Users").Rows(0).Item(1)
 
             Userlocation.Text = ds.Tables("Users").Rows(0).Item(2)
@@ -94,6 +95,9 @@ Partial Public Class InternetGreatestScores
             Userlocation9.Text = ds.Tables("Users").Rows(9).Item(2)
 
             UserScore9.Text = ds.Tables("Users").Rows(9).Item(3)
+            Catch ex As IndexOutOfRangeException
+                ' A board with fewer than ten scores shows the rows it has.
+            End Try
 
 
             con.Close()
@@ -114,6 +118,7 @@ Partial Public Class InternetGreatestScores
             MaxRows = ds.Tables("SpeedSubtraction").Rows.Count
             inc = -1
             'display the first record
+            Try
             UserNameSub.Text = ds.Tables("SpeedSubtraction").Rows(0).Item(1)
 
             UserLocationSub.Text = ds.Tables("SpeedSubtraction").Rows(0).Item(2)
@@ -170,6 +175,9 @@ Partial Public Class InternetGreatestScores
             SUserLocation9.Text = ds.Tables("SpeedSubtraction").Rows(9).Item(2)
 
             SUserScore9.Text = ds.Tables("SpeedSubtraction").Rows(9).Item(3)
+            Catch ex As IndexOutOfRangeException
+                ' A board with fewer than ten scores shows the rows it has.
+            End Try
 
 
             con.Close()
@@ -187,6 +195,7 @@ Partial Public Class InternetGreatestScores
             MaxRows = ds.Tables("MultipleChoiceL1").Rows.Count
             inc = -1
             'display the first record
+            Try
             MultChUser1.Text = ds.Tables("MultipleChoiceL1").Rows(0).Item(1)
 
             UserLocationMC1.Text = ds.Tables("MultipleChoiceL1").Rows(0).Item(2)
@@ -242,6 +251,9 @@ Partial Public Class InternetGreatestScores
             UserLocationMC10.Text = ds.Tables("MultipleChoiceL1").Rows(9).Item(2)
 
             UserScoreMC10.Text = ds.Tables("MultipleChoiceL1").Rows(9).Item(3)
+            Catch ex As IndexOutOfRangeException
+                ' A board with fewer than ten scores shows the rows it has.
+            End Try
 
 
             con.Close()
@@ -259,6 +271,7 @@ Partial Public Class InternetGreatestScores
             MaxRows = ds.Tables("TimesTablesThirtyMin").Rows.Count
             inc = -1
             'display the first record
+            Try
             TimesTablesUserName.Text = ds.Tables("TimesTablesThirtyMin").Rows(0).Item(1)
 
             TimesTablesLoc.Text = ds.Tables("TimesTablesThirtyMin").Rows(0).Item(2)
@@ -315,6 +328,9 @@ Partial Public Class InternetGreatestScores
             TimesTablesLoc9.Text = ds.Tables("TimesTablesThirtyMin").Rows(9).Item(2)
 
             TimesTablesSc9.Text = ds.Tables("TimesTablesThirtyMin").Rows(9).Item(3)
+            Catch ex As IndexOutOfRangeException
+                ' A board with fewer than ten scores shows the rows it has.
+            End Try
 
 
             con.Close()
@@ -335,6 +351,7 @@ Partial Public Class InternetGreatestScores
                 MaxRows = ds.Tables("MCMultipL1").Rows.Count
                 inc = -1
                 'display the first record
+                Try
                 MCMultipL1UserName.Text = ds.Tables("MCMultipL1").Rows(0).Item(1)
 
                 MCMultipL1Loc.Text = ds.Tables("MCMultipL1").Rows(0).Item(2)
@@ -391,11 +408,15 @@ Partial Public Class InternetGreatestScores
                 MCMultipL1Loc9.Text = ds.Tables("MCMultipL1").Rows(9).Item(2)
 
                 MCMultipL1Sc9.Text = ds.Tables("MCMultipL1").Rows(9).Item(3)
+                Catch ex As IndexOutOfRangeException
+                    ' A board with fewer than ten scores shows the rows it has.
+                End Try
 
 
                 con.Close()
             Catch ex As Exception
                 MessageBox.Show("Can not connect to the internet for online resources please check your internet connection and press the refresh button.")
+                refreshBtn.Show()
             End Try
 
             ' TopMost is only set when the outer block finishes, so after a load failure the form
@@ -404,12 +425,11 @@ Partial Public Class InternetGreatestScores
             ChampsFlashPageMultipleChoice1Additionvb.Hide()
 
         Catch ex As Exception
-            ' This catch covers the first four tables, including a table with fewer than ten rows,
-            ' because reading a missing row throws. The labels filled before the error keep their
-            ' values.
+            ' This catch covers connection failures on the first four tables. The labels filled
+            ' before the error keep their values.
             MessageBox.Show("Can not connect to the internet for online resources please check your connection and try again.")
-            ' The refresh button only appears on this path. A failure that the inner Try catches
-            ' shows its own message but leaves the button hidden.
+            ' The refresh button appears on this path. A failure that the inner Try catches
+            ' shows its own message and the button as well.
             refreshBtn.Show()
         End Try
 
@@ -433,10 +453,14 @@ Partial Public Class InternetGreatestScores
     End Sub
 
     ''' <summary>
-    ''' This sets the label from MultiplicationGameL1 when that text is non-empty, and otherwise
-    ''' from the main menu label. It does not query the tables again.
+    ''' This queries the tables again, then sets the label from MultiplicationGameL1 when that
+    ''' text is non-empty, and otherwise from the main menu label.
     ''' </summary>
     Private Sub refreshBtn_Click(sender As System.Object, e As System.EventArgs) Handles refreshBtn.Click
+        For Each tableName As String In New String() {"Users", "SpeedSubtraction", "MultipleChoiceL1", "TimesTablesThirtyMin", "MCMultipL1"}
+            If ds.Tables.Contains(tableName) Then ds.Tables(tableName).Clear()
+        Next
+        InternetGreatestScores_Load(sender, e)
         If MultiplicationGameL1.Text <> "" Then
             UserNameLoggedinLabel.Text = MultiplicationGameL1.Text
         Else
