@@ -366,11 +366,14 @@ Public Class Planets
 
             PictureBox36.Hide()
             PictureBox37.Show()
+            PictureBox57.Hide()
             PictureBox58.Show()
         End If
         If TextBox1.Text = "-2" Then
 
             PictureBox37.Hide()
+            PictureBox38.Show()
+            PictureBox58.Hide()
             PictureBox59.Show()
         End If
         ' This is the last frame. Stop ends the countdown; without it the ticks keep lowering the
