@@ -43,21 +43,24 @@ Public Class SpeedTestLogin
             con.Open()
 
             da = New SqlDataAdapter(sql, con)
-            Dim reader As SqlDataReader = cmd.ExecuteReader
-            ' Only the first matching row is read; with no match both boxes keep their earlier
-            ' values.
-            If reader.HasRows Then
-                reader.Read()
+            Using reader As SqlDataReader = cmd.ExecuteReader
+                ' Only the first matching row is read; with no match both boxes keep their earlier
+                ' values.
+                If reader.HasRows Then
+                    reader.Read()
 
-                txtUserName.Text = reader.GetValue(0).ToString()
-                txtUserLocation.Text = reader.GetValue(1).ToString()
+                    txtUserName.Text = reader.GetValue(0).ToString()
+                    txtUserLocation.Text = reader.GetValue(1).ToString()
 
-            End If
+                End If
+            End Using
 
 
         Catch ex As Exception
             ' Any failure lands here, including query errors, not only a lost connection.
             MessageBox.Show("Can not connect to the internet for online resources please check your connection")
+        Finally
+            con.Close()
         End Try
 
     End Sub
