@@ -159,12 +159,14 @@ Public Class SpellingList6
         UserScore.Show()
 
         InstructionLabel.Hide()
-        TextBox23.Enabled = True
-        TextBox24.Enabled = True
-        TextBox25.Enabled = True
-        TextBox26.Enabled = True
-        TextBox27.Enabled = True
-        TextBox28.Enabled = True
+        If TimerTextBox.Text = "40" Then
+            TextBox23.Enabled = True
+            TextBox24.Enabled = True
+            TextBox25.Enabled = True
+            TextBox26.Enabled = True
+            TextBox27.Enabled = True
+            TextBox28.Enabled = True
+        End If
 
         Timer1.Start()
         TimerTextBox.Show()
