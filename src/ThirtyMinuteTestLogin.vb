@@ -38,12 +38,15 @@ Public Class ThirtyMinuteTestLogin
                 txtUserName.Text = rd.GetValue(0).ToString
                 txtUserLocation.Text = rd.GetValue(1).ToString
             End If
+            rd.Close()
 
         Catch ex As Exception
 
             ' Any exception in the block shows this message, not only a lost connection.
             MessageBox.Show("Can not connect to the internet for online resources please check your connection")
 
+        Finally
+            con.Close()
         End Try
 
     End Sub
@@ -51,10 +54,12 @@ Public Class ThirtyMinuteTestLogin
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         If txtUserName.Text = "" Then
             MsgBox("Please fill in User name")
+            Exit Sub
 
         End If
         If txtUserLocation.Text = "" Then
             MsgBox("Please fill in your location")
+            Exit Sub
 
         End If
 
