@@ -6,13 +6,13 @@ Public Class TimesTables30MFlashPage
         HomeButton.Hide()
         WindowState = FormWindowState.Maximized
         UserNameLoggedinLabel.Text = HighScoreThirtyMinuteMultiplication.UserNameLoggedInLabel.Text
-        ' An empty location leaves AreaLabel with its designer text, and that text is what the
-        ' save stores as UserLocation.
+        ' An empty location clears AreaLabel, so the save stores an empty UserLocation.
         If ThirtyMinuteTestLogin.txtUserLocation.Text <> "" Then
 
             AreaLabel.Text = ThirtyMinuteTestLogin.txtUserLocation.Text
 
-
+        Else
+            AreaLabel.Text = ""
         End If
 
         LabelScore4.Text = HighScoreThirtyMinuteMultiplication.YourScore.Text
