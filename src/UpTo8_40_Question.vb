@@ -131,9 +131,9 @@ End Sub
         ' This line runs even after the form is hidden, so a new question is waiting if the form
         ' is shown again.
         CorrectAnswerTextBox.Text = (Label1.Text) * (Label3.Text)
-        ' Next(0, 8) excludes 8, so each operand is 0 to 7 and the sum is 0 to 14.
-        Label1.Text = MyRand.Next(0, 8).ToString
-        Label3.Text = MyRand.Next(0, 8).ToString
+        ' Next(0, 9) excludes 9, so each operand is 0 to 8 and the sum is 0 to 16.
+        Label1.Text = MyRand.Next(0, 9).ToString
+        Label3.Text = MyRand.Next(0, 9).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
     End Sub
@@ -157,8 +157,8 @@ End Sub
         Timer1.Start()
         ButtonNext.Enabled = True
         StartButton.Enabled = False
-        Label1.Text = MyRand.Next(0, 8).ToString
-        Label3.Text = MyRand.Next(0, 8).ToString
+        Label1.Text = MyRand.Next(0, 9).ToString
+        Label3.Text = MyRand.Next(0, 9).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
     End Sub
 
