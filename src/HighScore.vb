@@ -121,6 +121,7 @@ Public Class HighScore
             newRow("Score") = UserScore.Text
 
             ds.Tables("database1").Rows.Add(newRow) ''add row into adapter
+            MaxRows = MaxRows + 1
             da.Update(ds, "database1") ''update the adapter  with the new value and also the database
             MsgBox("New user added to the Database")
             btnAddNew.Enabled = True
@@ -134,6 +135,7 @@ Public Class HighScore
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdate.Click
+        If inc = -1 Then Exit Sub
         ''updateing database table to include the new entry to the textboxes
         Dim cb As New OleDbCommandBuilder(da) ''builds a command base on da, adapter
 
@@ -149,6 +151,7 @@ Public Class HighScore
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        If inc = -1 Then Exit Sub
 
         If MessageBox.Show("Do you really want to Delete this Record?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.No Then
             MsgBox("Operation Cancelled")

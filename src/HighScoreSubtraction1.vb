@@ -95,6 +95,7 @@ Public Class HighScoreSubtraction1
             newRow.Item("UserName1") = UserName.Text
             newRow.Item("UserScore1") = UserScore.Text
             ds.Tables("database1").Rows.Add(newRow)
+            MaxRows = MaxRows + 1
             da.Update(ds, "database1")
             MsgBox("New user added to the Database")
             btnAddNew.Enabled = True
@@ -104,6 +105,7 @@ Public Class HighScoreSubtraction1
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdate.Click
+        If inc = -1 Then Exit Sub
 
         Dim mxbCB As New OleDb.OleDbCommandBuilder(da)
         ds.Tables("database1").Rows(inc).Item(3) = UserName.Text
@@ -116,6 +118,7 @@ Public Class HighScoreSubtraction1
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        If inc = -1 Then Exit Sub
         If MessageBox.Show("Do you really want to Delete this Record?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.No Then
             MsgBox("Operation Cancelled")
         Else

@@ -200,6 +200,7 @@ Public Class HighScoreThirtyMinuteMultiplication
             NewRow("ThirtyMinuteTimesTableUserName") = UserName.Text
             NewRow("ThirtyMinuteTimesTableUserScore") = UserScore.Text
             ds.Tables("database1").Rows.Add(NewRow)
+            MaxRows = MaxRows + 1
             da.Update(ds, "database1")
             MsgBox("New user added to the Database")
             btnAddNew.Enabled = True
@@ -212,6 +213,7 @@ Public Class HighScoreThirtyMinuteMultiplication
     End Sub
 
     Private Sub BtnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdate.Click
+        If inc = -1 Then Exit Sub
 
 
         Dim cb As OleDbCommandBuilder
@@ -228,6 +230,7 @@ Public Class HighScoreThirtyMinuteMultiplication
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        If inc = -1 Then Exit Sub
 
 
 
