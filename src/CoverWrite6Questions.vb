@@ -234,11 +234,10 @@ Public Class CoverWrite6Questions
 
 
         Dim updateCmd As New OleDbCommandBuilder(da)
-        ' With MaxRows 3 and inc -1, this writes the words into row 2, then the next block sets
-        ' inc to 0 and writes row 0. After both blocks inc is always 0, so the lines below write
-        ' row 0 again. The message shows only when the table has one row and inc is already 0.
+        ' Each click copies the words into row 0, leaving inc at 0. The message shows only when
+        ' the table has one row and inc is already 0.
         If inc <> MaxRows - 1 Then
-            inc = MaxRows - 1
+            inc = 0
             NavigateRecords()
         Else
             MsgBox("No More Rows")

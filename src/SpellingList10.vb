@@ -70,7 +70,7 @@ Public Class SpellingList10
         ' NavigateRecords copies the ten word boxes into the row at inc; on the first click inc is
         ' still -1 from Load.
         If inc <> MaxRows - 1 Then
-            inc = MaxRows - 1
+            inc = 0
             NavigateRecords()
         Else
             MsgBox("No More Rows")
