@@ -38,9 +38,8 @@ Public Class Adding3Numbers30NT
 
         StartButton.Enabled = False
 
-        ' This is a plain text comparison, so an empty answer, extra spaces or a leading zero such
-        ' as "012" all count as wrong.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             ' Text plus 1 converts the label text to a number and stores the result back as text,
             ' so the later checks compare strings such as "20".
             IAmScore.Text = IAmScore.Text + 1

@@ -21,7 +21,8 @@ Public Class Addition16
     End Sub
 
     Private Sub ButtonNext_Click(sender As Object, e As EventArgs) Handles ButtonNext.Click
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             IAmScore.Text = IAmScore.Text + 1
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1

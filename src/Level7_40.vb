@@ -21,9 +21,8 @@ Public Class Level7_40
 
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        ' Answers are compared as text, so " 25" or "025" counts as wrong against "25", and an
-        ' empty box also counts as a mistake.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             IAmScore.Text = CStr(CDbl(IAmScore.Text) + 1)
         Else
             IncorrectAnswers.Text = CStr(CDbl(IncorrectAnswers.Text) + 1)

@@ -19,9 +19,8 @@ Public Class Level8_40
 
     Private Sub ButtonNext_Click(sender As System.Object, e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        ' This is a plain string comparison, so an answer typed with spaces or a leading zero,
-        ' such as "0108", counts as wrong.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             ' The label text is converted to a number, incremented and stored back as text, e.g.
             ' "3" + 1 gives "4".
             IAmScore.Text = IAmScore.Text + 1

@@ -22,8 +22,8 @@ Public Class Level9_40
 
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        ' Text is compared as strings, so "012", " 12" or an empty box all count as wrong.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             ' Late binding turns the label text into a number before adding one, so the score
             ' labels must only ever hold digits.
             IAmScore.Text = IAmScore.Text + 1

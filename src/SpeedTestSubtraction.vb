@@ -84,8 +84,8 @@ Public Class SpeedTestSubtraction
     Private Sub ButtonNext_Click(sender As System.Object, e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
 
-        ' This compares the two answers as text, so input such as " 5" or "05" counts as wrong.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             IAmScore.Text = IAmScore.Text + 1
 
         Else

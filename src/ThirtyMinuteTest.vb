@@ -104,9 +104,8 @@ Public Class ThirtyMinuteTest
 
     Private Sub ButtonNext_Click(sender As Object, e As EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        ' This is a plain text comparison, so "07", " 7" or an empty box counts as wrong even when
-        ' the number matches. For example, 7 x 8 gives "56", and only "56" scores.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             'the text boxes match up = CORRECT ANSWER they want 1
 
             IAmScore.Text += 1 'when the two match it will equate to true and will increment the text box by 1

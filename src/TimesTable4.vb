@@ -69,8 +69,8 @@ Public Class TimesTable4
         StartButton.Enabled = False
         Dim r As Integer
 
-        ' This is a plain text comparison, so "06", " 6" or an empty box all count as wrong.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
 
 
             ' The label text is converted to a number before adding, so "4" + 1 gives 5.

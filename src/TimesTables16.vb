@@ -61,8 +61,8 @@ Public Class TimesTables16
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
 
-        ' Answers are compared as text, so "081" or an answer with spaces counts as wrong.
-        If (UserAnswerTextBox.Text) = (CorrectAnswerTextBox.Text) Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             IAmScore.Text = CDbl(IAmScore.Text) + 1
         Else
             IncorrectAnswers.Text = CDbl(IncorrectAnswers.Text) + 1

@@ -66,8 +66,8 @@ Public Class TimesTables3
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
 
-        ' This is a plain text comparison, so an empty answer, "02" or " 2" counts as wrong.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             IAmScore.Text = IAmScore.Text + 1
 
 

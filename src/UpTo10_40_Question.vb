@@ -81,8 +81,8 @@ Public Class UpTo10_40_Question
 
         StartButton.Enabled = False
 
-        ' Plain string comparison, so "07", a stray space or an empty box all count as wrong.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
 
             ' Late-bound string plus number adds numerically, e.g. "12" + 1 gives 13, stored back
             ' as "13".

@@ -75,9 +75,8 @@ Public Class UpTo12_40_Question
         ' Start is disabled after the first answer so the clock cannot be restarted mid-test.
         StartButton.Enabled = False
 
-        ' This is a text comparison, so an empty box, " 18" or "018" all count as wrong when the
-        ' answer is 18.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             ' The label text is converted to a number before adding one, so "3" becomes 4.
             IAmScore.Text = IAmScore.Text + 1
         Else

@@ -67,9 +67,8 @@ Public Class UpTo14_40_Question
 
     Private Sub ButtonNext_Click(sender As Object, e As EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        ' The comparison is between strings, so an answer typed with a space or a leading zero,
-        ' such as "07", counts as a mistake.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             ' Adding 1 to the text converts it to a number first, so "3" becomes 4 rather than
             ' "31".
             IAmScore.Text = IAmScore.Text + 1

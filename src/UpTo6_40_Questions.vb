@@ -81,8 +81,8 @@ Public Class UpTo6_40_Questions
         StartButton.Enabled = False
 
 
-        ' This is a text comparison, so " 5" or "05" counts as wrong when the answer is 5.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
 
             ' Late binding turns the label text into a number before adding 1, so "3" becomes 4.
             IAmScore.Text = IAmScore.Text + 1

@@ -75,9 +75,8 @@ End Sub
 
         StartButton.Enabled = False
 
-        ' Answers are compared as text, so an empty box, "07" or " 7" counts as wrong even when
-        ' the number matches.
-        If UserAnswerTextBox.Text = CorrectAnswerTextBox.Text Then
+        Dim userValue As Integer
+        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
             ' The score lives only in the label text: VB converts it to a number, adds 1 and
             ' stores the result back as a string.
             IAmScore.Text += 1
