@@ -87,13 +87,15 @@ Public Class Audio7Spellings
         SpellingListTitle.Show()
         UserScore.Show()
         InstructionLabel.Hide()
-        TextBox23.Enabled = True
-        TextBox24.Enabled = True
-        TextBox25.Enabled = True
-        TextBox26.Enabled = True
-        TextBox27.Enabled = True
-        TextBox28.Enabled = True
-        TextBox29.Enabled = True
+        If TimerTextBox.Text = "45" Then
+            TextBox23.Enabled = True
+            TextBox24.Enabled = True
+            TextBox25.Enabled = True
+            TextBox26.Enabled = True
+            TextBox27.Enabled = True
+            TextBox28.Enabled = True
+            TextBox29.Enabled = True
+        End If
 
         Timer1.Start()
 

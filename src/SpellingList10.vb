@@ -103,16 +103,18 @@ Public Class SpellingList10
         UserScore.Show()
         InstructionLabel.Hide()
 
-        TextBox23.Enabled = True
-        TextBox24.Enabled = True
-        TextBox25.Enabled = True
-        TextBox26.Enabled = True
-        TextBox27.Enabled = True
-        TextBox28.Enabled = True
-        TextBox29.Enabled = True
-        TextBox30.Enabled = True
-        TextBox31.Enabled = True
-        TextBox32.Enabled = True
+        If TimerTextBox.Text = "60" Then
+            TextBox23.Enabled = True
+            TextBox24.Enabled = True
+            TextBox25.Enabled = True
+            TextBox26.Enabled = True
+            TextBox27.Enabled = True
+            TextBox28.Enabled = True
+            TextBox29.Enabled = True
+            TextBox30.Enabled = True
+            TextBox31.Enabled = True
+            TextBox32.Enabled = True
+        End If
 
         Timer1.Start()
 
