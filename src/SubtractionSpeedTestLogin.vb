@@ -63,6 +63,8 @@ Public Class SubtractionSpeedTestLogin
         Catch ex As Exception
             ' Any failure, from connecting or from the query, shows this same message.
             MessageBox.Show("Can not connect to the internet for online resources please check your connection")
+        Finally
+            con.Close()
         End Try
 
     End Sub

@@ -28,9 +28,10 @@ Public Class addingGameLogin
                 txtUserName.Text = reader.GetValue(0).ToString
                 txtUserLocation.Text = reader.GetValue(1).ToString()
             End If
-            con.Close()
         Catch ex As Exception
             MessageBox.Show("Can not connect to the internet for online resources please check your connection")
+        Finally
+            con.Close()
         End Try
     End Sub
 
