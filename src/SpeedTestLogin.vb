@@ -12,12 +12,13 @@ Public Class SpeedTestLogin
     Dim con As New SqlConnection
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        ' These checks only warn; the test window opens either way.
         If txtUserName.Text = "" Then
             MsgBox("Please fill in User name")
+            Exit Sub
         End If
         If txtUserLocation.Text = "" Then
             MsgBox("If your location is showing blank you need to restart the software because you have been showing idle to long")
+            Exit Sub
         End If
         OnlineTextBox.Show()
 
