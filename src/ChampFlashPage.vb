@@ -13,6 +13,8 @@ Public Class ChampFlashPage
         UserNameLoggedinLabel.Text = HighScore.UserNameLoggedInLabel.Text
         If SpeedTestLogin.txtUserLocation.Text <> "" Then
             AreaLabel.Text = SpeedTestLogin.txtUserLocation.Text
+        Else
+            AreaLabel.Text = ""
         End If
         For Each score In {LabelScore1, LabelScore2, LabelScore3, LabelScore4}
             score.Text = HighScore.YourScore.Text

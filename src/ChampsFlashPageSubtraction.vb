@@ -7,10 +7,10 @@ Public Class ChampsFlashPageSubtraction
         Me.WindowState = FormWindowState.Maximized
         ' These values are read once, at load, so the other forms must already hold them.
         UserNameLoggedinLabel.Text = HighScoreSubtraction1.UserNameLoggedInLabel.Text
-        ' With no location typed, AreaLabel keeps its designer text, and that text is what gets
-        ' submitted.
         If (SubtractionSpeedTestLogin.txtUserLocation.Text) <> "" Then
             AreaLabel.Text = SubtractionSpeedTestLogin.txtUserLocation.Text
+        Else
+            AreaLabel.Text = ""
         End If
         LabelScore4.Text = HighScoreSubtraction1.YourScore.Text
 
