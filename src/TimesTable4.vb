@@ -25,9 +25,9 @@ Public Class TimesTable4
         StartButton.Enabled = False
 
 
-        ' Next's upper bound is exclusive, so each factor is 0 to 3 and the product is 0 to 9.
-        Label1.Text = MyRand.Next(0, 4).ToString
-        Label3.Text = MyRand.Next(0, 4).ToString
+        ' Next's upper bound is exclusive, so each factor is 0 to 4 and the product is 0 to 16.
+        Label1.Text = MyRand.Next(0, 5).ToString
+        Label3.Text = MyRand.Next(0, 5).ToString
 
         ' Both label strings are converted to numbers before multiplying, so "3" and "2" give 6,
         ' stored as the text "6".
@@ -141,8 +141,8 @@ Public Class TimesTable4
 
         ' The answer is checked before the labels change, so the question is always replaced after
         ' marking.
-        Label1.Text = MyRand.Next(0, 4).ToString
-        Label3.Text = MyRand.Next(0, 4).ToString
+        Label1.Text = MyRand.Next(0, 5).ToString
+        Label3.Text = MyRand.Next(0, 5).ToString
         CorrectAnswerTextBox.Text = (Label1.Text * Label3.Text)
         UserAnswerTextBox.Text = ""
     End Sub

@@ -49,10 +49,10 @@ Public Class TimesTables16
         StartButton.Enabled = False
 
 
-        ' Next excludes its upper bound, so each factor is 0 to 15 and the answer is at most 225.
-        Label1.Text = MyRand.Next(0, 16).ToString
+        ' Next excludes its upper bound, so each factor is 0 to 16 and the answer is at most 256.
+        Label1.Text = MyRand.Next(0, 17).ToString
 
-        Label3.Text = MyRand.Next(0, 16).ToString
+        Label3.Text = MyRand.Next(0, 17).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) * CDbl(Label3.Text)
 
 
@@ -105,8 +105,8 @@ Public Class TimesTables16
         End If
 
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) * CDbl(Label3.Text)
-        Label1.Text = MyRand.Next(0, 16)
-        Label3.Text = MyRand.Next(0, 16)
+        Label1.Text = MyRand.Next(0, 17)
+        Label3.Text = MyRand.Next(0, 17)
 
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) * CDbl(Label3.Text)
 

@@ -11,9 +11,9 @@ Public Class TimesTables3
         ButtonNext.Enabled = True
         StartButton.Enabled = False
 
-        ' Random.Next excludes its upper bound, so each factor is 0, 1 or 2.
-        Label1.Text = MyRand.Next(0, 3).ToString
-        Label3.Text = MyRand.Next(0, 3).ToString
+        ' Random.Next excludes its upper bound, so each factor is 0 to 3.
+        Label1.Text = MyRand.Next(0, 4).ToString
+        Label3.Text = MyRand.Next(0, 4).ToString
         ' Both label texts are converted to numbers implicitly, e.g. "2" * "1" gives 2, which is
         ' stored back as the text "2".
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
@@ -121,8 +121,8 @@ Public Class TimesTables3
 
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
 
-        Label1.Text = MyRand.Next(0, 3).ToString
-        Label3.Text = MyRand.Next(0, 3).ToString
+        Label1.Text = MyRand.Next(0, 4).ToString
+        Label3.Text = MyRand.Next(0, 4).ToString
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
 
         'answer is empty

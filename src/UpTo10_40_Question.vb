@@ -138,9 +138,9 @@ Public Class UpTo10_40_Question
 
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) * CDbl(Label3.Text)
 
-        ' Next(0, 10) returns 0 to 9, so sums range from 0 to 18.
-        Label1.Text = MyRand.Next(0, 10).ToString
-        Label3.Text = MyRand.Next(0, 10).ToString
+        ' Next(0, 11) returns 0 to 10, so sums range from 0 to 20.
+        Label1.Text = MyRand.Next(0, 11).ToString
+        Label3.Text = MyRand.Next(0, 11).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
     End Sub
@@ -166,8 +166,8 @@ Public Class UpTo10_40_Question
         ButtonNext.Enabled = True
         StartButton.Enabled = False
 
-        Label1.Text = MyRand.Next(0, 10).ToString
-        Label3.Text = MyRand.Next(0, 10).ToString
+        Label1.Text = MyRand.Next(0, 11).ToString
+        Label3.Text = MyRand.Next(0, 11).ToString
 
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
     End Sub

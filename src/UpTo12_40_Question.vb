@@ -125,10 +125,10 @@ Public Class UpTo12_40_Question
             Hide()
         End If
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
-        ' Random.Next excludes its upper bound, so each number is 0 to 11 and the sum is 0 to 22.
+        ' Random.Next excludes its upper bound, so each number is 0 to 12 and the sum is 0 to 24.
         ' For example, 7 and 11 give 18.
-        Label1.Text = MyRand.Next(0, 12).ToString
-        Label3.Text = MyRand.Next(0, 12).ToString
+        Label1.Text = MyRand.Next(0, 13).ToString
+        Label3.Text = MyRand.Next(0, 13).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
     End Sub
@@ -157,8 +157,8 @@ Public Class UpTo12_40_Question
         Timer1.Start()
         ButtonNext.Enabled = True
         StartButton.Enabled = False
-        Label1.Text = MyRand.Next(0, 12).ToString
-        Label3.Text = MyRand.Next(0, 12).ToString
+        Label1.Text = MyRand.Next(0, 13).ToString
+        Label3.Text = MyRand.Next(0, 13).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
     End Sub
 

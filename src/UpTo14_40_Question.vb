@@ -112,9 +112,9 @@ Public Class UpTo14_40_Question
         End If
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
 
-        ' The upper bound of Next is exclusive, so each number is from 0 to 13.
-        Label1.Text = MyRand.Next(0, 14).ToString
-        Label3.Text = MyRand.Next(0, 14).ToString
+        ' The upper bound of Next is exclusive, so each number is from 0 to 14.
+        Label1.Text = MyRand.Next(0, 15).ToString
+        Label3.Text = MyRand.Next(0, 15).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
         UserAnswerTextBox.Text = ""
     End Sub
@@ -138,8 +138,8 @@ Public Class UpTo14_40_Question
         Timer1.Start()
         ButtonNext.Enabled = True
         StartButton.Enabled = False
-        Label1.Text = MyRand.Next(0, 14).ToString
-        Label3.Text = MyRand.Next(0, 14).ToString
+        Label1.Text = MyRand.Next(0, 15).ToString
+        Label3.Text = MyRand.Next(0, 15).ToString
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
     End Sub
 

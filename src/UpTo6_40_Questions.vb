@@ -145,9 +145,9 @@ Public Class UpTo6_40_Questions
 
         CorrectAnswerTextBox.Text = Label1.Text * Label3.Text
 
-        ' The upper bound is exclusive, so each operand is 0 to 5 and the sum is 0 to 10.
-        Label1.Text = MyRand.Next(0, 6).ToString
-        Label3.Text = MyRand.Next(0, 6).ToString
+        ' The upper bound is exclusive, so each operand is 0 to 6 and the sum is 0 to 12.
+        Label1.Text = MyRand.Next(0, 7).ToString
+        Label3.Text = MyRand.Next(0, 7).ToString
 
         ' CDbl makes this numeric addition. With plain strings, "3" + "2" would give "32".
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
@@ -179,8 +179,8 @@ Public Class UpTo6_40_Questions
         Timer1.Start()
         ButtonNext.Enabled = True
         StartButton.Enabled = False
-        Label1.Text = MyRand.Next(0, 6).ToString
-        Label3.Text = MyRand.Next(0, 6).ToString
+        Label1.Text = MyRand.Next(0, 7).ToString
+        Label3.Text = MyRand.Next(0, 7).ToString
 
         CorrectAnswerTextBox.Text = CDbl(Label1.Text) + CDbl(Label3.Text)
 
