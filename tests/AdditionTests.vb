@@ -82,6 +82,7 @@ Public Class AdditionTests
             Dim untimed = MyProject.Forms.Adding3Numbers30NT
             Assert.True(untimed.Visible)
             untimed.StartButton.PerformClick()
+            Assert.Equal(3, {untimed.Label1.Text, untimed.Label3.Text, untimed.Label14.Text}.Distinct().Count())
             Quiz.Answer(untimed, True)
             Assert.Equal("1", untimed.IAmScore.Text)
             Quiz.AnswerRightly(untimed, 19)

@@ -25,6 +25,47 @@ Public Class OnlineScoresTests
     End Sub
 
     <Fact>
+    Public Sub AShortBoardShowsTheRowsItHasAndTheLaterBoardsStillLoad()
+        OnlineScores.Scalar("CREATE TABLE UsersKept AS SELECT * FROM Users")
+        Try
+            OnlineScores.Scalar("DELETE FROM Users WHERE id NOT IN (SELECT id FROM Users ORDER BY UserScore DESC LIMIT 3)")
+            Using dialogs As New Dialogs
+                MyProject.Forms.InternetGreatestScores = Nothing
+                Dim leaderboard = MyProject.Forms.InternetGreatestScores
+                leaderboard.Show()
+                Assert.Empty(dialogs.Shown)
+                Assert.Equal(CInt(OnlineScores.Scalar("SELECT MIN(UserScore) FROM Users")), CInt(leaderboard.UserScore2.Text))
+                Assert.Equal(CInt(OnlineScores.Scalar("SELECT MAX(MCMultipL1Sc) FROM MCMultipL1")), CInt(leaderboard.MCMultipL1Sc.Text))
+                leaderboard.Button1.PerformClick()
+            End Using
+        Finally
+            OnlineScores.Scalar("DELETE FROM Users")
+            OnlineScores.Scalar("INSERT INTO Users SELECT * FROM UsersKept")
+            OnlineScores.Scalar("DROP TABLE UsersKept")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RefreshAfterAFailedLoadFillsTheBoardAgain()
+        Using dialogs As New Dialogs
+            MyProject.Forms.InternetGreatestScores = Nothing
+            Dim leaderboard = MyProject.Forms.InternetGreatestScores
+            OnlineScores.Scalar("ALTER TABLE MCMultipL1 RENAME TO MCMultipL1Away")
+            Try
+                leaderboard.Show()
+            Finally
+                OnlineScores.Scalar("ALTER TABLE MCMultipL1Away RENAME TO MCMultipL1")
+            End Try
+            Assert.Contains(dialogs.Shown, Function(text) text.StartsWith("Can not connect"))
+            Assert.True(leaderboard.refreshBtn.Visible)
+            leaderboard.refreshBtn.PerformClick()
+            Assert.False(leaderboard.refreshBtn.Visible)
+            Assert.Equal(CInt(OnlineScores.Scalar("SELECT MAX(MCMultipL1Sc) FROM MCMultipL1")), CInt(leaderboard.MCMultipL1Sc.Text))
+            leaderboard.Button1.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ThePupilsEmailWithAnyKeySignsInAsTrial()
         Using dialogs As New Dialogs
             MyProject.Forms.Login = Nothing

@@ -43,6 +43,10 @@ Public Class SpellingTests
             audio.Timer1.Interval = 20
             Using speech As New Speech(Function() audio.TimerTextBox.Text)
                 audio.TimerButton.PerformClick()
+                Screens.WaitFor(Function() Not audio.TextBox23.Enabled)
+                ' Start pressed again during the countdown leaves a passed word's box locked.
+                audio.TimerButton.PerformClick()
+                Assert.False(audio.TextBox23.Enabled)
                 Screens.WaitFor(Function() audio.ButtonGrade.Enabled)
                 Assert.Equal({"35 question 1", "35 because", "30 question 2", "30 friend", "25 question 3", "25 people",
                               "20 question 4", "20 said", "15 question 5", "15 would", "10 question 6", "10 could",
@@ -74,6 +78,7 @@ Public Class SpellingTests
             Next
             CType(Screens.Part(list, "btnUpdate"), Button).PerformClick()
             Assert.Contains("Data updated", dialogs.Shown)
+            Assert.Equal("", Database.Row("Capitals4.accdb", "SELECT Spelling1 FROM Capitals ORDER BY ID DESC LIMIT 1")(0))
             list = Screens.Fresh(screenName)
             list.Show()
             Assert.Equal(words, Enumerable.Range(1, count).Select(Function(i) Screens.Part(list, "TextBox" & i).Text))

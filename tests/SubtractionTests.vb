@@ -11,6 +11,9 @@ Public Class SubtractionTests
             level.StartButton.PerformClick()
             Quiz.AnswerRightly(level, 1, Function(a, b) a - b)
             Assert.Equal("1", level.IAmScore.Text)
+            level.UserAnswerTextBox.Text = " 0" & level.CorrectAnswerTextBox.Text
+            level.ButtonNext.PerformClick()
+            Assert.Equal("2", level.IAmScore.Text)
             For i = 1 To 5
                 Quiz.Answer(level, False)
             Next
