@@ -60,12 +60,11 @@ Public Class Level6_40
             StartButton.Enabled = False
         End If
         If IAmScore.Text = "40" Then
-            Dim PyVoice
-            PyVoice = CreateObject("Sapi.Spvoice")
+            Dim voice
+            voice = CreateObject("Sapi.Spvoice")
             Dim speakPass As String = "u have passed"
-            Dim SayMs5 As String = "5"
             ' Speak with no flags waits for the speech to finish before the message box appears.
-            PyVoice.Speak(speakPass)
+            voice.Speak(speakPass)
             MsgBox("Level complete please go to next level")
             Level7_40.Show()
             Me.Hide()
