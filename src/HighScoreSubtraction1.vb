@@ -89,7 +89,7 @@ Public Class HighScoreSubtraction1
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Commit.Click
         If inc <> -1 Then
-            Dim mxbCB As New OleDb.OleDbCommandBuilder(da)
+            Dim cb As New OleDb.OleDbCommandBuilder(da)
             Dim newRow As DataRow = ds.Tables("database1").NewRow
 
             newRow.Item("UserName1") = UserName.Text
@@ -107,7 +107,7 @@ Public Class HighScoreSubtraction1
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdate.Click
         If inc = -1 Then Exit Sub
 
-        Dim mxbCB As New OleDb.OleDbCommandBuilder(da)
+        Dim cb As New OleDb.OleDbCommandBuilder(da)
         ds.Tables("database1").Rows(inc).Item(3) = UserName.Text
         ds.Tables("database1").Rows(inc).Item(4) = UserScore.Text
 
@@ -122,7 +122,7 @@ Public Class HighScoreSubtraction1
         If MessageBox.Show("Do you really want to Delete this Record?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.No Then
             MsgBox("Operation Cancelled")
         Else
-            Dim mxbCB As New OleDb.OleDbCommandBuilder(da)
+            Dim cb As New OleDb.OleDbCommandBuilder(da)
             ds.Tables("database1").Rows(inc).Delete()
             MaxRows = MaxRows - 1
             inc = 0
@@ -161,7 +161,7 @@ Public Class HighScoreSubtraction1
 
         ' The builder must exist before da.Update so the adapter has INSERT, UPDATE and DELETE
         ' commands. Those commands need tblContacts to return a key column.
-        Dim mxbCB As New OleDb.OleDbCommandBuilder(da)
+        Dim cb As New OleDb.OleDbCommandBuilder(da)
         ds.Tables("database1").Rows(inc).Item(3) = UserName.Text
         ds.Tables("database1").Rows(inc).Item(4) = UserScore.Text
 
