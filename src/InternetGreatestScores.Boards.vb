@@ -457,9 +457,7 @@ Partial Public Class InternetGreatestScores
     ''' text is non-empty, and otherwise from the main menu label.
     ''' </summary>
     Private Sub refreshBtn_Click(sender As System.Object, e As System.EventArgs) Handles refreshBtn.Click
-        For Each tableName As String In New String() {"Users", "SpeedSubtraction", "MultipleChoiceL1", "TimesTablesThirtyMin", "MCMultipL1"}
-            If ds.Tables.Contains(tableName) Then ds.Tables(tableName).Clear()
-        Next
+        ds.Clear()
         InternetGreatestScores_Load(sender, e)
         If MultiplicationGameL1.Text <> "" Then
             UserNameLoggedinLabel.Text = MultiplicationGameL1.Text
