@@ -38,8 +38,7 @@ Public Class Adding3Numbers30NT
 
         StartButton.Enabled = False
 
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             ' Text plus 1 converts the label text to a number and stores the result back as text,
             ' so the later checks compare strings such as "20".
             IAmScore.Text = IAmScore.Text + 1

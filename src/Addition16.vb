@@ -21,8 +21,7 @@ Public Class Addition16
     End Sub
 
     Private Sub ButtonNext_Click(sender As Object, e As EventArgs) Handles ButtonNext.Click
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             IAmScore.Text = IAmScore.Text + 1
         Else
             IncorrectAnswers.Text = IncorrectAnswers.Text + 1

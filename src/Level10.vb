@@ -20,8 +20,7 @@ Public Class Level10
         'disable start button
         StartButton.Enabled = False
         'click on the next button if correct adds to the score
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             ' VB converts the label text to a number and back. This works only because these
             ' labels hold digit strings set by this form.
             IAmScore.Text = IAmScore.Text + 1

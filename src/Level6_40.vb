@@ -22,10 +22,7 @@ Public Class Level6_40
 
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        ' This compares numbers, not text, so "07" or a trailing space counts as correct when
-        ' the answer is 7.
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             ' VB converts the label text to a number to add 1, then stores the sum back as text.
             IAmScore.Text = IAmScore.Text + 1
         Else

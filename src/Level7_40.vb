@@ -21,8 +21,7 @@ Public Class Level7_40
 
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             IAmScore.Text = CStr(CDbl(IAmScore.Text) + 1)
         Else
             IncorrectAnswers.Text = CStr(CDbl(IncorrectAnswers.Text) + 1)

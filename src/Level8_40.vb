@@ -19,8 +19,7 @@ Public Class Level8_40
 
     Private Sub ButtonNext_Click(sender As System.Object, e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             ' The label text is converted to a number, incremented and stored back as text, e.g.
             ' "3" + 1 gives "4".
             IAmScore.Text = IAmScore.Text + 1

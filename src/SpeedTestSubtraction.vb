@@ -84,8 +84,7 @@ Public Class SpeedTestSubtraction
     Private Sub ButtonNext_Click(sender As System.Object, e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
 
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             IAmScore.Text = IAmScore.Text + 1
 
         Else

@@ -104,8 +104,7 @@ Public Class ThirtyMinuteTest
 
     Private Sub ButtonNext_Click(sender As Object, e As EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             'the text boxes match up = CORRECT ANSWER they want 1
 
             IAmScore.Text += 1 'when the two match it will equate to true and will increment the text box by 1

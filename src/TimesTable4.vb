@@ -69,8 +69,7 @@ Public Class TimesTable4
         StartButton.Enabled = False
         Dim r As Integer
 
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
 
 
             ' The label text is converted to a number before adding, so "4" + 1 gives 5.

@@ -61,8 +61,7 @@ Public Class TimesTables16
     Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
 
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             IAmScore.Text = CDbl(IAmScore.Text) + 1
         Else
             IncorrectAnswers.Text = CDbl(IncorrectAnswers.Text) + 1

@@ -81,8 +81,7 @@ Public Class UpTo10_40_Question
 
         StartButton.Enabled = False
 
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
 
             ' Late-bound string plus number adds numerically, e.g. "12" + 1 gives 13, stored back
             ' as "13".

@@ -75,8 +75,7 @@ Public Class UpTo12_40_Question
         ' Start is disabled after the first answer so the clock cannot be restarted mid-test.
         StartButton.Enabled = False
 
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             ' The label text is converted to a number before adding one, so "3" becomes 4.
             IAmScore.Text = IAmScore.Text + 1
         Else

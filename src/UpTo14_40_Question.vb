@@ -67,8 +67,7 @@ Public Class UpTo14_40_Question
 
     Private Sub ButtonNext_Click(sender As Object, e As EventArgs) Handles ButtonNext.Click
         StartButton.Enabled = False
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             ' Adding 1 to the text converts it to a number first, so "3" becomes 4 rather than
             ' "31".
             IAmScore.Text = IAmScore.Text + 1

@@ -81,8 +81,7 @@ Public Class UpTo6_40_Questions
         StartButton.Enabled = False
 
 
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
 
             ' Late binding turns the label text into a number before adding 1, so "3" becomes 4.
             IAmScore.Text = IAmScore.Text + 1

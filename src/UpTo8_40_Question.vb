@@ -75,8 +75,7 @@ End Sub
 
         StartButton.Enabled = False
 
-        Dim userValue As Integer
-        If Integer.TryParse(UserAnswerTextBox.Text, userValue) AndAlso userValue.ToString() = CorrectAnswerTextBox.Text.Trim() Then
+        If IsRightAnswer(UserAnswerTextBox.Text, CorrectAnswerTextBox.Text) Then
             ' The score lives only in the label text: VB converts it to a number, adds 1 and
             ' stores the result back as a string.
             IAmScore.Text += 1
