@@ -12,12 +12,12 @@ Public Class ChampsFlashPageMultipleChoice1Additionvb
                 con.Open()
 
                 Using cmd As SqlCommand = con.CreateCommand()
-                    cmd.CommandText = "insert into TimesTablesThirtyMin([UserNameTimesTablesThirtyMin],[UserLocationTimesTablesThirtyMin],[UserScoreTimesTablesThirtyMin]) values (@UserNameTimesTablesThirtyMin, @UserLocationTimesTablesThirtyMin, @UserScoreTimesTablesThirtyMin)"
-                    cmd.Parameters.AddWithValue("@UserNameTimesTablesThirtyMin", UserNameLoggedinLabel.Text)
-                    cmd.Parameters.AddWithValue("@UserLocationTimesTablesThirtyMin", AreaLabel.Text)
+                    cmd.CommandText = "insert into MultipleChoiceL1([UserNameMC1],[UserLocationMC1],[UserScoreMC1]) values (@UserNameMC1, @UserLocationMC1, @UserScoreMC1)"
+                    cmd.Parameters.AddWithValue("@UserNameMC1", UserNameLoggedinLabel.Text)
+                    cmd.Parameters.AddWithValue("@UserLocationMC1", AreaLabel.Text)
                     ' The saved score comes from LabelScore2. Load gives all four score labels the
                     ' same value, so any of them would do.
-                    cmd.Parameters.AddWithValue("@UserScoreTimesTablesThirtyMin", LabelScore2.Text)
+                    cmd.Parameters.AddWithValue("@UserScoreMC1", LabelScore2.Text)
 
                     MsgBox("con open")
                     Dim i = cmd.ExecuteNonQuery()

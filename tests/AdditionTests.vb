@@ -134,7 +134,7 @@ Public Class AdditionTests
             Screens.ClickOn(champion.Label9)
             Dim leaderboard = MyProject.Forms.InternetGreatestScores
             Assert.True(leaderboard.Visible)
-            Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("TimesTablesUserName", "TimesTablesUserName"), OnlineScores.Column("TimesTablesSc", "TimesTablesSc"))
+            Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("MultChUser1", "MultChUser", 2), OnlineScores.Column("UserScoreMC1", "UserScoreMC", 2))
             Assert.Contains("amy 13", rows)
         End Using
     End Sub
