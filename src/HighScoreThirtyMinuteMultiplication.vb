@@ -221,8 +221,8 @@ Public Class HighScoreThirtyMinuteMultiplication
 
         'Update existing user in the database
 
-        ds.Tables("database1").Rows(inc).Item(11) = UserName.Text
-        ds.Tables("database1").Rows(inc).Item(12) = UserScore.Text
+        ds.Tables("database1").Rows(inc).Item(12) = UserName.Text
+        ds.Tables("database1").Rows(inc).Item(13) = UserScore.Text
         da.Update(ds, "database1")
         MsgBox("Data updated")
         con.Close()
@@ -256,7 +256,7 @@ Public Class HighScoreThirtyMinuteMultiplication
             ' in Rows and reading its fields throws.
             da.Update(ds, "database1") 'This updates the database.
 
-            NavigateRecords() 'This calls the Sub NavigateRecords
+            If MaxRows > 0 Then NavigateRecords() 'This calls the Sub NavigateRecords when a row is left
             con.Close() 'This closes the connection.
         End If
 
