@@ -182,13 +182,12 @@ Public Class additionLevel1HighScore
 
         cb = New OleDbCommandBuilder(da)
 
-        ' Delete only marks the row. Update removes it, so MaxRows is lowered by hand, and row 0
-        ' must remain afterwards.
+        ' Delete only marks the row. Update removes it, so MaxRows is lowered by hand.
         ds.Tables("database1").Rows(inc).Delete()
         MaxRows = MaxRows - 1
         inc = 0
         da.Update(ds, "database1")
-        NavigateRecords()
+        If MaxRows > 0 Then NavigateRecords()
         con.Close()
     End Sub
 End Class

@@ -125,9 +125,8 @@ Public Class HighScore
             da.Update(ds, "database1") ''update the adapter  with the new value and also the database
             MsgBox("New user added to the Database")
             btnAddNew.Enabled = True
-            ' This gives the Update button the opposite state of Delete: with Delete enabled, 1 <
-            ' 1 is False.
-            BtnUpdate.Enabled = If(btnDelete.Enabled, 1, 0) < 1
+            BtnUpdate.Enabled = True
+            btnDelete.Enabled = True
             con.Close()
         Else
         End If
@@ -162,11 +161,10 @@ Public Class HighScore
 
         ds.Tables("database1").Rows(inc).Delete()
         MaxRows = MaxRows - 1
-        ' After Update the deleted row leaves the table, so row 0 is shown next. If none are left,
-        ' NavigateRecords throws.
+        ' After Update the deleted row leaves the table, so row 0 is shown next if one is left.
         inc = 0
         da.Update(ds, "database1")
-        NavigateRecords() 'reflect changes in the form
+        If MaxRows > 0 Then NavigateRecords() 'reflect changes in the form
         con.Close()
     End Sub
 

@@ -99,7 +99,8 @@ Public Class HighScoreSubtraction1
             da.Update(ds, "database1")
             MsgBox("New user added to the Database")
             btnAddNew.Enabled = True
-            BtnUpdate.Enabled = btnDelete.Enabled > 1
+            BtnUpdate.Enabled = True
+            btnDelete.Enabled = True
             con.Close()
         End If
     End Sub
@@ -127,9 +128,9 @@ Public Class HighScoreSubtraction1
             MaxRows = MaxRows - 1
             inc = 0
             ' Update sends the DELETE and then removes the row from the table, so indices shift
-            ' before row 0 is read. If no rows are left, that read fails.
+            ' before row 0 is read, if one is left.
             da.Update(ds, "database1")
-            NavigateRecords()
+            If MaxRows > 0 Then NavigateRecords()
             con.Close()
         End If
 
