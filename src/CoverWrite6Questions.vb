@@ -35,8 +35,9 @@ Public Class CoverWrite6Questions
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMark.Click
 
-        ' This is an exact string match, so a stray space marks the word wrong. Score is not reset
-        ' here, so grading again adds to the earlier total.
+        ' This is an exact string match, so a stray space marks the word wrong. Each grading counts
+        ' from zero.
+        Score.Text = "0"
         If TextBox1.Text = TextBox21.Text Then
             Score.Text = Score.Text + 1
             ' Each tick image sits at nearly the same place as its cross image, PictureBox1 with
@@ -173,9 +174,8 @@ Public Class CoverWrite6Questions
             voice5.speak(TextBox6.Text)
         End If
 
-        ' Stopping on every tick means each Start press gives exactly one tick, so reaching "190"
-        ' from "200" takes ten presses, and each later word ten more.
-        Timer1.Stop()
+        ' The countdown stops once the last word has been spoken.
+        If TimerTextBox.Text = "140" Then Timer1.Stop()
 
     End Sub
 

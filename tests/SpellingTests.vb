@@ -20,6 +20,9 @@ Public Class SpellingTests
             Next
             cover.ButtonMark.PerformClick()
             Assert.Equal("4", cover.Score.Text)
+            ' Grading again counts the same answers once.
+            cover.ButtonMark.PerformClick()
+            Assert.Equal("4", cover.Score.Text)
             Assert.True({cover.PictureBox1, cover.PictureBox2, cover.PictureBox3, cover.PictureBox4, cover.PictureBox25, cover.PictureBox26}.All(Function(p) p.Visible))
             Assert.False({cover.PictureBox21, cover.PictureBox5}.Any(Function(p) p.Visible))
             cover.Button2.PerformClick()
