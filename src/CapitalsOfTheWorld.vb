@@ -621,12 +621,12 @@ Public Class CapitalsOfTheWorld
         End If
 
         If Country.Text = "Niger" Then
-            PictureBox2.Image = My.Resources.Resources1.Nigeria
+            PictureBox2.Image = My.Resources.Resources1.niger
 
         End If
 
         If Country.Text = "Nigeria" Then
-            PictureBox2.Image = My.Resources.Resources1.niger
+            PictureBox2.Image = My.Resources.Resources1.Nigeria
         End If
 
         If Country.Text = "North Korea" Then
@@ -771,10 +771,10 @@ Public Class CapitalsOfTheWorld
             PictureBox2.Image = My.Resources.Resources1.Taiwan
         End If
         If Country.Text = "Tajikistan" Then
-            PictureBox2.Image = My.Resources.Resources1.Tanzania
+            PictureBox2.Image = My.Resources.Resources1.Tajikistan
         End If
         If Country.Text = "Tanzania" Then
-            PictureBox2.Image = My.Resources.Resources1.Bangladesh
+            PictureBox2.Image = My.Resources.Resources1.Tanzania
         End If
         If Country.Text = "Thailand" Then
             PictureBox2.Image = My.Resources.Resources1.Thailand
@@ -1349,12 +1349,12 @@ Public Class CapitalsOfTheWorld
         End If
 
         If Country.Text = "Niger" Then
-            PictureBox2.Image = My.Resources.Resources1.Nigeria
+            PictureBox2.Image = My.Resources.Resources1.niger
 
         End If
 
         If Country.Text = "Nigeria" Then
-            PictureBox2.Image = My.Resources.Resources1.niger
+            PictureBox2.Image = My.Resources.Resources1.Nigeria
         End If
 
         If Country.Text = "North Korea" Then
@@ -1499,10 +1499,10 @@ Public Class CapitalsOfTheWorld
             PictureBox2.Image = My.Resources.Resources1.Taiwan
         End If
         If Country.Text = "Tajikistan" Then
-            PictureBox2.Image = My.Resources.Resources1.Tanzania
+            PictureBox2.Image = My.Resources.Resources1.Tajikistan
         End If
         If Country.Text = "Tanzania" Then
-            PictureBox2.Image = My.Resources.Resources1.Bangladesh
+            PictureBox2.Image = My.Resources.Resources1.Tanzania
         End If
         If Country.Text = "Thailand" Then
             PictureBox2.Image = My.Resources.Resources1.Thailand
