@@ -29,12 +29,12 @@ Public Class TimesTables30MFlashPage
                 con.Open()
 
                 Using cmd As SqlCommand = con.CreateCommand()
-                    cmd.CommandText = "insert into Users([UserName],[UserLocation],[UserScore]) values (@UserName, @UserLocation, @UserScore)"
-                    cmd.Parameters.AddWithValue("@UserName", UserNameLoggedinLabel.Text)
-                    cmd.Parameters.AddWithValue("@UserLocation", AreaLabel.Text)
+                    cmd.CommandText = "insert into TimesTablesThirtyMin([UserNameTimesTablesThirtyMin],[UserLocationTimesTablesThirtyMin],[UserScoreTimesTablesThirtyMin]) values (@UserNameTimesTablesThirtyMin, @UserLocationTimesTablesThirtyMin, @UserScoreTimesTablesThirtyMin)"
+                    cmd.Parameters.AddWithValue("@UserNameTimesTablesThirtyMin", UserNameLoggedinLabel.Text)
+                    cmd.Parameters.AddWithValue("@UserLocationTimesTablesThirtyMin", AreaLabel.Text)
                     ' The score goes in as the label's text, so the server must convert it to the
                     ' column's type.
-                    cmd.Parameters.AddWithValue("@UserScore", LabelScore2.Text)
+                    cmd.Parameters.AddWithValue("@UserScoreTimesTablesThirtyMin", LabelScore2.Text)
                     MsgBox("con open")
                     Dim recordsaffected As Integer = cmd.ExecuteNonQuery()
 

@@ -78,7 +78,7 @@ Public Class MultiplicationTests
             Screens.ClickOn(champion.Label9)
             Dim leaderboard = MyProject.Forms.InternetGreatestScores
             Assert.True(leaderboard.Visible)
-            Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("UserName", "UserName"), OnlineScores.Column("UserScore", "UserScore"))
+            Dim rows = OnlineScores.Rows(leaderboard, OnlineScores.Column("TimesTablesUserName", "TimesTablesUserName"), OnlineScores.Column("TimesTablesSc", "TimesTablesSc"))
             Assert.Contains("amy 13", rows)
             leaderboard.Button1.PerformClick()
             Assert.True(MyProject.Forms.MathsForAll.Visible)
